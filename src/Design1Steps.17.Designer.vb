@@ -1,0 +1,4 @@
+Partial Class Design1Steps
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class Design1Steps
+    Inherits System.Windows.Forms.Form
+
+End Class

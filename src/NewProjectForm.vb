@@ -1,0 +1,59 @@
+Public Class NewProjectForm
+
+    Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        On Error Resume Next
+        DateTextbox.Text = Date.Today
+        ' Shows this form inside the main window. An error here or on the date line is ignored by
+        ' On Error Resume Next.
+        Me.MdiParent = SoftwareMainForm
+    End Sub
+
+
+    Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://www.garretor.com")
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        System.Diagnostics.Process.Start("http://www.garretor.net")
+    End Sub
+
+
+    Private Sub ExportImportToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        On Error Resume Next
+        Design1Steps.Close()
+        rate.Close()
+        Design1Steps = Nothing
+        rate = Nothing
+        Design1Steps.Show()
+
+    End Sub
+
+    Private Sub StartButton_Click(sender As Object, e As EventArgs) Handles StartButton.Click
+        ' Errors from showing either form are skipped without any message.
+        On Error Resume Next
+
+        ' RatingMode picks the screen: False opens the design steps, True the rating form.
+        ' MyFileTypeIsDesign records which one was chosen.
+        If RatingMode = False Then
+            MyFileTypeIsDesign = True
+            Design1Steps.Visible = True
+            Design1Steps.BringToFront()
+            StartupForm.SendToBack()
+
+        End If
+
+        If RatingMode = True Then
+            MyFileTypeIsDesign = False
+            rate.Visible = True
+            rate.BringToFront()
+            StartupForm.SendToBack()
+
+        End If
+
+    End Sub
+
+    Private Sub LinkLabel5_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        On Error Resume Next
+        System.Diagnostics.Process.Start("https://www.tube-bundle-tools.example")
+    End Sub
+End Class

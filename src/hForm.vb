@@ -1,0 +1,15 @@
+Public Class hForm
+
+    Private Sub hForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Sets the main window as MDI parent, so this screen opens inside it.
+        Me.MdiParent = SoftwareMainForm
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Try
+            Me.Close()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+End Class

@@ -1,0 +1,4 @@
+Partial Class rate
+    Inherits System.Windows.Forms.Form
+
+End Class
