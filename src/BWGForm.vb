@@ -1,0 +1,3 @@
+Public Class BWGForm
+
+End Class

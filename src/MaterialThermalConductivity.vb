@@ -1,0 +1,3 @@
+Public Class MaterialThermalConductivity
+
+End Class

@@ -1,0 +1,3 @@
+Public Class MaxVelocitiesForm
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SaveForm
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SummaryForm
+
+End Class

@@ -1,0 +1,3 @@
+Public Class SummaryForm2
+
+End Class

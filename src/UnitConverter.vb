@@ -1,0 +1,3 @@
+Public Class UnitConverter
+
+End Class
