@@ -10,7 +10,7 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        NewProjectForm.DateTextbox.Text = Date.Today()
+        NewProjectForm.DateTextbox.Value = Date.Today()
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Design Example - SI Units"
         NewProjectForm.RevisionTextbox.Text = "XX"
@@ -111,8 +111,8 @@ Partial Module mdem
 
         If CalAction = 2 Then
             rate.T_JhTextBox.Visible = False
-            rate.T_NuTextBox.Text = FormatNumber(181.803, 3)
             rate.TubeCorrelationsListBox.Text = "Nu = 0.027 * [Re^0.8] * [Pr^0.33] * [u/u wall]^0.14"
+            rate.T_NuTextBox.Text = FormatNumber(181.803, 3)
             rate.T_CalculateRadioButton.Checked = True
             ' hi = Nu·k/di = 181.803 × 0.6065 / 0.02292 ≈ 4810.8 W/m²K.
             rate.HeatTransferCoeff_hi_Label.Text = FormatNumber(4810.799, 3)
@@ -120,8 +120,8 @@ Partial Module mdem
 
         If CalAction = 3 Then
             rate.S_JhTextBox.Visible = False
-            rate.S_NuTextBox.Text = FormatNumber(175.883, 3)
             rate.ShellSideCorrelationListBox.Text = "Nu = 0.351 * [Re^0.55] * [Pr^0.33] * [u/u wall]^0.14"
+            rate.S_NuTextBox.Text = FormatNumber(175.883, 3)
             rate.S_CalculateHoRadioButton.Checked = True
             rate.S_CalculateHoLabel.Text = FormatNumber(4305.736, 3)
             ' The counter-current end differences are 35 − 25.713 = 9.287 and 25.001 − 20 = 5.001,
@@ -169,7 +169,7 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        NewProjectForm.DateTextbox.Text = Date.Today()
+        NewProjectForm.DateTextbox.Value = Date.Today()
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Rating Example - English Units"
         NewProjectForm.RevisionTextbox.Text = "XX"

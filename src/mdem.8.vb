@@ -49,9 +49,9 @@ Partial Module mdem
             rate.T_JhTextBox.Visible = False
             '** Determining the j factor using Example 5.12
             '******* Nusselt number and heat transfer Coefficient **********
-            rate.T_NuTextBox.Text = FormatNumber(142.12, 3)
             ' Setting the list's Text selects an item only if this exact string is in the list.
             rate.TubeCorrelationsListBox.Text = "Nu = f/2 * (Re - 1000) * Pr / 1 + 12.7 * [(f/2)^0.5] * [(Pr^0.67) - 1]"
+            rate.T_NuTextBox.Text = FormatNumber(142.12, 3)
             rate.T_CalculateRadioButton.Checked = True
             rate.HeatTransferCoeff_hi_Label.Text = FormatNumber(661.756, 3)
             'Re = 2.81E+04 Pr = 6.57 
@@ -63,8 +63,8 @@ Partial Module mdem
             '****** u / u wall = 1 for liquids
             '************ from fig 5.9b getting Jh by extrapolation
             rate.S_JhTextBox.Visible = False
-            rate.S_NuTextBox.Text = FormatNumber(160.47, 3)
             rate.ShellSideCorrelationListBox.Text = "Nu = 0.491 * [Re^0.51] * [Pr^0.33] * [u/u wall]^0.14"
+            rate.S_NuTextBox.Text = FormatNumber(160.47, 3)
             rate.S_CalculateHoRadioButton.Checked = True
             rate.S_CalculateHoLabel.Text = FormatNumber(682.851, 3)
             '*** Determining the the LMTD Temperature difference parameters

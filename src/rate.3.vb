@@ -454,12 +454,12 @@ Partial Public Class rate
         ' A viscosity-ratio exponent of 0 drops the [u/uw] term from the description. For example,
         ' the row "Dittus,0.023,0.8,0.4,0" shows "Nu = 0.023 * [Re^0.8] * [Pr^0.4]"; with 0.14 in
         ' the fifth field, " * [u/uw]^0.14" is appended.
-        If TCorr2DataGridView.SelectedRows(0).Cells(4).Value = 0 Then
-            T_CorrelationDescLabel.Text = TCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf _
-                & "Nu = " & TCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & TCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]"
+        If TCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value = 0 Then
+            T_CorrelationDescLabel.Text = TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf _
+                & "Nu = " & TCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]"
         Else
-            T_CorrelationDescLabel.Text = TCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf _
-                & "Nu = " & TCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & TCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]" & " * [u/uw]^" & TCorr2DataGridView.SelectedRows(0).Cells(4).Value
+            T_CorrelationDescLabel.Text = TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf _
+                & "Nu = " & TCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]" & " * [u/uw]^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value
 
         End If
 
@@ -494,10 +494,10 @@ Partial Public Class rate
         If T_viscwall <> 0 Then
             ' The correlation is looked up by the name in the first cell, so names in nudata.csv
             ' need to be unique.
-            T_corr = Calculate_User_Correlation(TCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, False, T_Re, T_Pr, T_visc, T_viscwall)
+            T_corr = Calculate_User_Correlation(TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, False, T_Re, T_Pr, T_visc, T_viscwall)
 
         Else
-            T_corr = Calculate_User_Correlation(TCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, True, T_Re, T_Pr, 1, 1)
+            T_corr = Calculate_User_Correlation(TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, T_Re, T_Pr, 1, 1)
         End If
         ' The result is shown with three decimals, e.g. 123.4567 shows as 123.457, with grouping
         ' taken from regional settings.
@@ -511,12 +511,12 @@ Partial Public Class rate
         ' shell side.
         If ShellSideCorrelationListBox.SelectedIndex <> -1 Then ShellSideCorrelationListBox.ClearSelected()
 
-        If SCorr2DataGridView.SelectedRows(0).Cells(4).Value = 0 Then
-            S_correlationdesctextLabel.Text = SCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf _
-                & "Nu = " & SCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & SCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]"
+        If SCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value = 0 Then
+            S_correlationdesctextLabel.Text = SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf _
+                & "Nu = " & SCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]"
         Else
-            S_correlationdesctextLabel.Text = SCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf _
-                & "Nu = " & SCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & SCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]" & " * [u/uw]^" & SCorr2DataGridView.SelectedRows(0).Cells(4).Value
+            S_correlationdesctextLabel.Text = SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf _
+                & "Nu = " & SCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]" & " * [u/uw]^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value
         End If
 
         Dim T_visc, T_viscwall, T_Re, T_Pr, T_corr As Double
@@ -546,10 +546,10 @@ Partial Public Class rate
         ' The same zero wall-viscosity rule as the tube side applies, so 0 yields a viscosity
         ' ratio of 1.
         If T_viscwall <> 0 Then
-            T_corr = Calculate_User_Correlation(SCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, False, T_Re, T_Pr, T_visc, T_viscwall)
+            T_corr = Calculate_User_Correlation(SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, False, T_Re, T_Pr, T_visc, T_viscwall)
 
         Else
-            T_corr = Calculate_User_Correlation(SCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, True, T_Re, T_Pr, 1, 1)
+            T_corr = Calculate_User_Correlation(SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, T_Re, T_Pr, 1, 1)
         End If
         S_NuTextBox.Text = FormatNumber(T_corr, 3, , , )
 

@@ -5,7 +5,7 @@ Partial Public Class rate
     ''' Under On Error Resume Next, a failing statement is skipped and loading continues, so a
     ''' partly configured form can still appear.
     ''' </summary>
-    Private Sub rate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         On Error Resume Next
 
 
