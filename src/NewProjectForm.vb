@@ -44,6 +44,9 @@ Public Class NewProjectForm
 
         If RatingMode = True Then
             MyFileTypeIsDesign = False
+            ' Made an MDI child before it is first shown: under Mono a form this wide that becomes one
+            ' only in its Load takes the whole program down when it is closed.
+            rate.MdiParent = SoftwareMainForm
             rate.Visible = True
             rate.BringToFront()
             StartupForm.SendToBack()

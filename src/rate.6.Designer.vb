@@ -256,7 +256,7 @@ Partial Class rate
         '
         Me.R_DutyLabel.AutoSize = True
         Me.R_DutyLabel.ForeColor = System.Drawing.Color.Black
-        Me.R_DutyLabel.Location = New System.Drawing.Point(230, 28)
+        Me.R_DutyLabel.Location = New System.Drawing.Point(225, 28)
         Me.R_DutyLabel.Name = "R_DutyLabel"
         Me.R_DutyLabel.Size = New System.Drawing.Size(10, 13)
         Me.R_DutyLabel.TabIndex = 1
@@ -266,7 +266,7 @@ Partial Class rate
         '
         Me.R_DutyUnitLabel.AutoSize = True
         Me.R_DutyUnitLabel.ForeColor = System.Drawing.Color.Black
-        Me.R_DutyUnitLabel.Location = New System.Drawing.Point(300, 28)
+        Me.R_DutyUnitLabel.Location = New System.Drawing.Point(325, 28)
         Me.R_DutyUnitLabel.Name = "R_DutyUnitLabel"
         Me.R_DutyUnitLabel.Size = New System.Drawing.Size(10, 13)
         Me.R_DutyUnitLabel.TabIndex = 2
@@ -286,7 +286,7 @@ Partial Class rate
         '
         Me.R_HTALabel.AutoSize = True
         Me.R_HTALabel.ForeColor = System.Drawing.Color.Black
-        Me.R_HTALabel.Location = New System.Drawing.Point(230, 58)
+        Me.R_HTALabel.Location = New System.Drawing.Point(225, 58)
         Me.R_HTALabel.Name = "R_HTALabel"
         Me.R_HTALabel.Size = New System.Drawing.Size(10, 13)
         Me.R_HTALabel.TabIndex = 4
@@ -296,7 +296,7 @@ Partial Class rate
         '
         Me.R_HTAUnitLabel.AutoSize = True
         Me.R_HTAUnitLabel.ForeColor = System.Drawing.Color.Black
-        Me.R_HTAUnitLabel.Location = New System.Drawing.Point(300, 58)
+        Me.R_HTAUnitLabel.Location = New System.Drawing.Point(325, 58)
         Me.R_HTAUnitLabel.Name = "R_HTAUnitLabel"
         Me.R_HTAUnitLabel.Size = New System.Drawing.Size(10, 13)
         Me.R_HTAUnitLabel.TabIndex = 5
@@ -316,7 +316,7 @@ Partial Class rate
         '
         Me.LMTDLabel.AutoSize = True
         Me.LMTDLabel.ForeColor = System.Drawing.Color.Black
-        Me.LMTDLabel.Location = New System.Drawing.Point(230, 88)
+        Me.LMTDLabel.Location = New System.Drawing.Point(225, 88)
         Me.LMTDLabel.Name = "LMTDLabel"
         Me.LMTDLabel.Size = New System.Drawing.Size(10, 13)
         Me.LMTDLabel.TabIndex = 7
@@ -326,7 +326,7 @@ Partial Class rate
         '
         Me.LMTDUnitLabel.AutoSize = True
         Me.LMTDUnitLabel.ForeColor = System.Drawing.Color.Black
-        Me.LMTDUnitLabel.Location = New System.Drawing.Point(300, 88)
+        Me.LMTDUnitLabel.Location = New System.Drawing.Point(325, 88)
         Me.LMTDUnitLabel.Name = "LMTDUnitLabel"
         Me.LMTDUnitLabel.Size = New System.Drawing.Size(10, 13)
         Me.LMTDUnitLabel.TabIndex = 8
@@ -356,7 +356,7 @@ Partial Class rate
         '
         Me.HotOutsideOutletTempLabel.AutoSize = True
         Me.HotOutsideOutletTempLabel.ForeColor = System.Drawing.Color.Black
-        Me.HotOutsideOutletTempLabel.Location = New System.Drawing.Point(230, 118)
+        Me.HotOutsideOutletTempLabel.Location = New System.Drawing.Point(225, 118)
         Me.HotOutsideOutletTempLabel.Name = "HotOutsideOutletTempLabel"
         Me.HotOutsideOutletTempLabel.Size = New System.Drawing.Size(10, 13)
         Me.HotOutsideOutletTempLabel.TabIndex = 11
@@ -366,7 +366,7 @@ Partial Class rate
         '
         Me.HotOutsideOutletTempUnitLabel.AutoSize = True
         Me.HotOutsideOutletTempUnitLabel.ForeColor = System.Drawing.Color.Black
-        Me.HotOutsideOutletTempUnitLabel.Location = New System.Drawing.Point(300, 118)
+        Me.HotOutsideOutletTempUnitLabel.Location = New System.Drawing.Point(325, 118)
         Me.HotOutsideOutletTempUnitLabel.Name = "HotOutsideOutletTempUnitLabel"
         Me.HotOutsideOutletTempUnitLabel.Size = New System.Drawing.Size(10, 13)
         Me.HotOutsideOutletTempUnitLabel.TabIndex = 12
@@ -396,7 +396,7 @@ Partial Class rate
         '
         Me.ColdsideOutletTemLabel.AutoSize = True
         Me.ColdsideOutletTemLabel.ForeColor = System.Drawing.Color.Black
-        Me.ColdsideOutletTemLabel.Location = New System.Drawing.Point(230, 148)
+        Me.ColdsideOutletTemLabel.Location = New System.Drawing.Point(225, 148)
         Me.ColdsideOutletTemLabel.Name = "ColdsideOutletTemLabel"
         Me.ColdsideOutletTemLabel.Size = New System.Drawing.Size(10, 13)
         Me.ColdsideOutletTemLabel.TabIndex = 15
@@ -406,7 +406,7 @@ Partial Class rate
         '
         Me.ColdsideOutletTemUnitLabel.AutoSize = True
         Me.ColdsideOutletTemUnitLabel.ForeColor = System.Drawing.Color.Black
-        Me.ColdsideOutletTemUnitLabel.Location = New System.Drawing.Point(300, 148)
+        Me.ColdsideOutletTemUnitLabel.Location = New System.Drawing.Point(325, 148)
         Me.ColdsideOutletTemUnitLabel.Name = "ColdsideOutletTemUnitLabel"
         Me.ColdsideOutletTemUnitLabel.Size = New System.Drawing.Size(10, 13)
         Me.ColdsideOutletTemUnitLabel.TabIndex = 16
