@@ -161,9 +161,9 @@ Partial Class rate
         Me.T_IDUnitLabel.ForeColor = System.Drawing.Color.Black
         Me.T_IDUnitLabel.Location = New System.Drawing.Point(225, 102)
         Me.T_IDUnitLabel.Name = "T_IDUnitLabel"
-        Me.T_IDUnitLabel.Size = New System.Drawing.Size(16, 13)
+        Me.T_IDUnitLabel.Size = New System.Drawing.Size(10, 13)
         Me.T_IDUnitLabel.TabIndex = 11
-        Me.T_IDUnitLabel.Text = "mm"
+        Me.T_IDUnitLabel.Text = "-"
         Me.T_IDUnitLabel.Visible = False
         '
         'Label13
