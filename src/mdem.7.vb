@@ -10,7 +10,7 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        NewProjectForm.DateTextbox.Text = Date.Today()
+        NewProjectForm.DateTextbox.Value = Date.Today()
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Design Example - SI Units"
         NewProjectForm.RevisionTextbox.Text = "XX"
@@ -169,7 +169,7 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        NewProjectForm.DateTextbox.Text = Date.Today()
+        NewProjectForm.DateTextbox.Value = Date.Today()
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Rating Example - English Units"
         NewProjectForm.RevisionTextbox.Text = "XX"
