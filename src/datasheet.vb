@@ -196,7 +196,7 @@ Module datasheet
             p34 = New Microsoft.Reporting.WinForms.ReportParameter("spressureallow", Design1Steps.S_PMaxText.Text & " " & Design1Steps.S_PressureUnitCombo.Text) 'S max delta P
             p35 = New Microsoft.Reporting.WinForms.ReportParameter("tpressureallow", Design1Steps.T_PMaxText.Text & " " & Design1Steps.T_PressureUnitCombo.Text) 'T max delta P
             p36 = New Microsoft.Reporting.WinForms.ReportParameter("spressurecalc", Design1Steps.S_TotalPressureDropLabel.Text & " " & Design1Steps.S_TotalPressureDropLabelUnitLabel.Text) 'S calc delta P
-            p37 = New Microsoft.Reporting.WinForms.ReportParameter("tpressurecalc", Design1Steps.T_TotalPRessureDropLabel.Text & " " & Design1Steps.S_TotalPressureDropLabelUnitLabel.Text) 'T calc delta P
+            p37 = New Microsoft.Reporting.WinForms.ReportParameter("tpressurecalc", Design1Steps.T_TotalPRessureDropLabel.Text & " " & Design1Steps.T_TotalPRessureDropUnitLabel.Text) 'T calc delta P
             p38 = New Microsoft.Reporting.WinForms.ReportParameter("sfouling", Design1Steps.S_FoulingText.Text & " " & Design1Steps.S_FoulingFacUnitLabel.Text) 'S Fouling fac
             p39 = New Microsoft.Reporting.WinForms.ReportParameter("tfouling", Design1Steps.T_FoulingText.Text & " " & Design1Steps.T_FoulingFactorUnitLabel.Text) 'T Fouling fac
             p40 = New Microsoft.Reporting.WinForms.ReportParameter("sdesignpressure", Design1Steps.S_DesignPressureLabel.Text & " " & Design1Steps.S_DesignPressureUnitLabel.Text) 'S design pressure
@@ -260,7 +260,7 @@ Module datasheet
             p70 = New Microsoft.Reporting.WinForms.ReportParameter("nobaffles", Design1Steps.NumberofBafflesLabel.Text) 'NumberofBafflesLabel
             ' The baffle spacing unit likewise comes from the shared BaffleSpacingUnit value, not
             ' from a label.
-            p71 = New Microsoft.Reporting.WinForms.ReportParameter("bafflespacing", Design1Steps.BaffleSpacingTextbox.Text & " " & BaffleSpacingUnit) 'Baffle spacing
+            p71 = New Microsoft.Reporting.WinForms.ReportParameter("bafflespacing", If(Design1Steps.ChecktoChangeCheckbox.Checked, Design1Steps.BaffleSpacingTextbox.Text, Design1Steps.CalcBaffleSpacingLabel.Text) & " " & BaffleSpacingUnit) 'Baffle spacing
             ' The name must match the report's parameter name exactly, so it is kept as spelled.
             ' Changing it here alone would leave the baffle type unset.
             p72 = New Microsoft.Reporting.WinForms.ReportParameter("buffletype", Design1Steps.TypeCombobox.Text) 'baffle type
@@ -375,7 +375,7 @@ Module datasheet
             ' Overdesign does not apply in rating mode and is printed as "/".
             p87 = New Microsoft.Reporting.WinForms.ReportParameter("overdesign", "/")
             p53 = New Microsoft.Reporting.WinForms.ReportParameter("scoefficient", rate.S_CalculateHoLabel.Text & " " & units.OverallHeatTransferCoeeficientUnit) 'S coefficient
-            p54 = New Microsoft.Reporting.WinForms.ReportParameter("tcoefficient", rate.T_CalcualteHiLabel.Text & " " & units.OverallHeatTransferCoeeficientUnit) 'T coefficient
+            p54 = New Microsoft.Reporting.WinForms.ReportParameter("tcoefficient", rate.HeatTransferCoeff_hi_Label.Text & " " & units.OverallHeatTransferCoeeficientUnit) 'T coefficient
             p55 = New Microsoft.Reporting.WinForms.ReportParameter("lmtd", rate.LMTDLabel.Text & " " & rate.LMTDUnitLabel.Text) 'lmtd uncor
             p56 = New Microsoft.Reporting.WinForms.ReportParameter("lmtdcor", rate.LMTDLabel.Text & " " & rate.LMTDUnitLabel.Text) 'lmtd cor
             p57 = New Microsoft.Reporting.WinForms.ReportParameter("udesign", rate.R_OverallHTCDEsignLabel.Text & " " & units.OverallHeatTransferCoeeficientUnit) 'U calc
@@ -400,7 +400,7 @@ Module datasheet
             p72 = New Microsoft.Reporting.WinForms.ReportParameter("buffletype", "Segmental") 'baffle type
             ' Rating mode appends the percent sign to the baffle cut, while design mode prints the
             ' combo text as it stands.
-            p73 = New Microsoft.Reporting.WinForms.ReportParameter("cut", rate.BuffleCutLabel.Text & "%") 'baffle cut
+            p73 = New Microsoft.Reporting.WinForms.ReportParameter("cut", rate.BaffleCutTextbox.Text & "%") 'baffle cut
             p74 = New Microsoft.Reporting.WinForms.ReportParameter("sheadthick", "/") 'shell head thickness
             p75 = New Microsoft.Reporting.WinForms.ReportParameter("tsheetthick", "/") 'tube sheet thickness
             p76 = New Microsoft.Reporting.WinForms.ReportParameter("channelthick", "/") 'channel head thickness

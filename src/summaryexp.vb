@@ -325,8 +325,7 @@ Module summaryexp
             TPressureCell.Value = Design1Steps.T_PMaxText.Text & " " & Design1Steps.T_PressureUnitCombo.Text
 
             TotalPressureDropCell.Value = Design1Steps.S_TotalPressureDropLabel.Text & " " & Design1Steps.S_TotalPressureDropLabelUnitLabel.Text
-            ' Both pressure-drop cells are labelled with the shell-side unit label.
-            FoulingFactorCell.Value = Design1Steps.T_TotalPRessureDropLabel.Text & " " & Design1Steps.S_TotalPressureDropLabelUnitLabel.Text
+            FoulingFactorCell.Value = Design1Steps.T_TotalPRessureDropLabel.Text & " " & Design1Steps.T_TotalPRessureDropUnitLabel.Text
 
             CalculateHotCell.Value = Design1Steps.S_FoulingText.Text & " " & Design1Steps.S_FoulingFacUnitLabel.Text
 
@@ -426,7 +425,7 @@ Module summaryexp
             ShellThickCell.Value = Design1Steps.NumberofBafflesLabel.Text
 
             ' The unit comes from units.BaffleSpacingUnit.
-            TubeThickCell.Value = Design1Steps.BaffleSpacingTextbox.Text & " " & units.BaffleSpacingUnit
+            TubeThickCell.Value = If(Design1Steps.ChecktoChangeCheckbox.Checked, Design1Steps.BaffleSpacingTextbox.Text, Design1Steps.CalcBaffleSpacingLabel.Text) & " " & units.BaffleSpacingUnit
             HeadThickCell.Value = Design1Steps.TypeCombobox.Text
 
             HeatArea.Value = Design1Steps.BaffleCutaCombobox.Text
@@ -588,7 +587,7 @@ Module summaryexp
 
             ODsCell.Value = "NA"
 
-            TubeNumberCell.Value = rate.T_DITextbox.Text & " " & rate.T_IDUnitLabel.Text
+            TubeNumberCell.Value = rate.T_DITextbox.Text & " " & rate.T_DIUnitLabel.Text
 
 
             TubeOuterDiamCell.Value = rate.T_ODTextbox.Text & " " & rate.T_ODUnitLabel.Text
