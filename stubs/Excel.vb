@@ -26,7 +26,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
             Set(value As Boolean)
                 _visible = value
-                If value AndAlso _workbooks.Last IsNot Nothing Then _windows.Add(SheetWindow.ShowSheet(_workbooks.Last.ActiveSheet))
+                If value AndAlso _workbooks.Last IsNot Nothing Then _windows.Add(SheetWindow.ShowSheet(_workbooks.Last))
             End Set
         End Property
 
@@ -50,7 +50,7 @@ Namespace Microsoft.Office.Interop.Excel
         ''' <summary>Reads the file into memory; the file itself is never written back.</summary>
         Public Function Open(Filename As String) As Workbook
             Using fs As New FileStream(Filename, FileMode.Open, FileAccess.Read)
-                Dim book As New Workbook(WorkbookFactory.Create(fs))
+                Dim book As New Workbook(WorkbookFactory.Create(fs), Path.GetFileName(Filename))
                 _books.Add(book)
                 Return book
             End Using
@@ -59,7 +59,7 @@ Namespace Microsoft.Office.Interop.Excel
         Public Function Add(Optional Template As Object = Nothing) As Workbook
             Dim wb As New XSSFWorkbook()
             wb.CreateSheet("Sheet1")
-            Dim book As New Workbook(wb)
+            Dim book As New Workbook(wb, "Book1")
             _books.Add(book)
             Return book
         End Function
@@ -67,10 +67,12 @@ Namespace Microsoft.Office.Interop.Excel
 
     Public Class Workbook
         Friend ReadOnly Book As IWorkbook
+        Friend ReadOnly Name As String
         Friend ActiveSheet As Worksheet
 
-        Friend Sub New(wb As IWorkbook)
+        Friend Sub New(wb As IWorkbook, bookName As String)
             Book = wb
+            Name = bookName
             If wb.NumberOfSheets > 0 Then ActiveSheet = New Worksheet(wb.GetSheetAt(0))
         End Sub
 
@@ -117,10 +119,7 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Property Cells(RowIndex As Object, ColumnIndex As Object) As Object
-            Get
-                Return New Range(Sheet, CInt(RowIndex) - 1, CInt(ColumnIndex) - 1).Value
-            End Get
+        Public WriteOnly Property Cells(RowIndex As Object, ColumnIndex As Object) As Object
             Set(value As Object)
                 Dim r As New Range(Sheet, CInt(RowIndex) - 1, CInt(ColumnIndex) - 1)
                 r.Value = value
@@ -220,8 +219,9 @@ Namespace Microsoft.Office.Interop.Excel
     Friend Class SheetWindow
         Inherits Form
 
-        Friend Shared Function ShowSheet(ws As Worksheet) As Form
-            Dim f As New SheetWindow With {.Text = ws.Sheet.SheetName, .Width = 800, .Height = 600}
+        Friend Shared Function ShowSheet(book As Workbook) As Form
+            Dim ws = book.ActiveSheet
+            Dim f As New SheetWindow With {.Text = book.Name & " - " & ws.Sheet.SheetName, .Width = 800, .Height = 600}
             Dim grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False, .Name = "SheetGrid"}
             Dim rows = ws.Values()
             Dim width = 0

@@ -5,7 +5,6 @@ Namespace Microsoft.Reporting.WinForms
 
     Public Enum ProcessingMode
         Local = 0
-        Remote = 1
     End Enum
 
     Public Class ReportParameter
@@ -20,7 +19,6 @@ Namespace Microsoft.Reporting.WinForms
 
     Public Class LocalReport
         Friend ReadOnly Parameters As New List(Of ReportParameter)
-        Friend Event Changed()
 
         Public Property ReportEmbeddedResource As String
 
@@ -28,18 +26,16 @@ Namespace Microsoft.Reporting.WinForms
         Public Sub SetParameters(parameter As ReportParameter)
             Dim i = Parameters.FindIndex(Function(p) p.Name = parameter.Name)
             If i >= 0 Then Parameters(i) = parameter Else Parameters.Add(parameter)
-            RaiseEvent Changed()
         End Sub
 
         Public Sub Refresh()
-            RaiseEvent Changed()
         End Sub
     End Class
 
     Public Class ReportViewer
         Inherits UserControl
 
-        Private WithEvents _report As New LocalReport
+        Private ReadOnly _report As New LocalReport
         Private ReadOnly _list As New ListView With {.Dock = DockStyle.Fill, .View = View.Details, .FullRowSelect = True, .Name = "ParameterList"}
 
         Public Property ProcessingMode As ProcessingMode
@@ -56,7 +52,7 @@ Namespace Microsoft.Reporting.WinForms
             Controls.Add(_list)
         End Sub
 
-        Public Sub RefreshReport() Handles _report.Changed
+        Public Sub RefreshReport()
             _list.BeginUpdate()
             _list.Items.Clear()
             For Each p In _report.Parameters

@@ -1,0 +1,128 @@
+Public Class DatasheetTests
+    ''' <summary>Report1 cells and the datasheet parameters summaryexp and datasheet fill from the same values.</summary>
+    Private Shared ReadOnly SameValues As String(,) = {
+        {"B2", "mycompany"}, {"C9", "sfluidname"}, {"F9", "tfluidname"}, {"C11", "smassflow"}, {"F11", "tmassflow"},
+        {"C15", "stempin"}, {"D15", "stempout"}, {"F15", "ttempin"}, {"H15", "ttempout"}, {"H23", "tpressurecalc"},
+        {"C33", "duty"}, {"C34", "scoefficient"}, {"F34", "tcoefficient"}, {"D37", "udesign"}, {"H37", "uclean"},
+        {"C47", "sid"}, {"C48", "tid"}, {"H48", "tod"}, {"C49", "area"}, {"H49", "notubes"}, {"H50", "tubelength"},
+        {"C53", "bafflespacing"}, {"H53", "cut"}, {"C21", "smolwt"}, {"C61", "comments"}}
+
+    <Fact>
+    Public Sub DesignExample1DatasheetAndExcelDatasheetShowTheResults()
+        DatasheetSteps.KeepUnhandled()
+        Dim staged = DatasheetSteps.StageBesideExe("Designrep.xltx", "Designrep.xlt")
+        Try
+            Dim before = staged.Select(Function(f) File.ReadAllBytes(f)).ToList()
+            Ui.Run(Sub()
+                       Dim d = DatasheetSteps.RunExample("Example 1 - Oil Exchanger - Design Mode (SI Units)")
+                       DatasheetSteps.Press(d.exportdatasheetbtn)
+                       Dim x = Ui.Forms.exportdatasheet
+                       x.S_MolWtTextBox.Text = "170"
+                       x.commentstxt.Text = "Test remark"
+                       DatasheetSteps.Press(x.exportdatasheetbtn)
+                       Dim p = Ui.AllControls(Ui.Forms.datasheet1).OfType(Of ListView)().Single().Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
+                       Assert.Equal(88, p.Count)
+                       Assert.Equal("Company name", p("mycompany"))
+                       Assert.Equal("Petroleum Oil", p("sfluidname"))
+                       Assert.Equal("91000 kg/h", p("tmassflow"))
+                       Assert.Equal("215 " & d.S_TempUnitCombo.Text, p("stempin"))
+                       Assert.Equal(FormatNumber(2166.053, 3) & " kW", p("duty"))
+                       Assert.Equal(FormatNumber(809.342, 3) & " " & d.HeatTransferCoeff_hi_UnitLabel.Text, p("tcoefficient"))
+                       Assert.Equal(FormatNumber(277.357, 3) & " " & d.CleanUoCalcUnitLabel.Text, p("udesign"))
+                       Assert.Equal(d.T_TotalPRessureDropLabel.Text & " " & d.T_TotalPRessureDropUnitLabel.Text, p("tpressurecalc"))
+                       Assert.Equal("600 mm", p("sid"))
+                       Assert.Equal("120 " & IxdaVo.units.BaffleSpacingUnit, p("bafflespacing"))
+                       Assert.Equal("Test remark", p("comments"))
+
+                       For Each xls In {False, True}
+                           x.xlsRadioButton.Checked = xls
+                           x.xlsxRadioButton.Checked = Not xls
+                           DatasheetSteps.Press(x.Commandexportxls)
+                           Dim g = DatasheetSteps.SheetGrid(If(xls, "Designrep.xlt - Report1", "Designrep.xltx - Report1"))
+                           For i = 0 To SameValues.GetLength(0) - 1
+                               Assert.Equal(p(SameValues(i, 1)), DatasheetSteps.Cell(g, SameValues(i, 0)))
+                           Next
+                           Assert.Equal("Shell side coefficient (ho)", DatasheetSteps.Cell(g, "A34"))
+                           Assert.Equal("Baffle spacing", DatasheetSteps.Cell(g, "A53"))
+                           g.FindForm().Close()
+                       Next
+                   End Sub)
+            Assert.Equal(before, staged.Select(Function(f) File.ReadAllBytes(f)).ToList())
+        Finally
+            DatasheetSteps.Unstage(staged)
+        End Try
+    End Sub
+End Class
+
+''' <summary>Steps shared by the datasheet and import tests.</summary>
+Friend Module DatasheetSteps
+    Private _keeping As Boolean
+
+    ''' <summary>
+    ''' Under Mono an exception left unhandled in a UI event (the test host aborts the UI thread when
+    ''' it ends) calls Application.Exit, whose closing event on the main form calls it again until
+    ''' the stack overflows. Keeps such exceptions in Ui.Messages instead; the abort is dropped.
+    ''' </summary>
+    Public Sub KeepUnhandled()
+        Ui.Run(Sub()
+                   If _keeping Then Return
+                   _keeping = True
+                   AddHandler Application.ThreadException, Sub(s, e)
+                                                               If Not TypeOf e.Exception Is Threading.ThreadAbortException Then Ui.Messages.Add("Unhandled: " & e.Exception.ToString())
+                                                           End Sub
+               End Sub)
+    End Sub
+
+    ''' <summary>Selects the tab pages holding the button, as a user would, then clicks it.</summary>
+    Public Sub Press(b As Button)
+        Dim c As Control = b
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
+            c = c.Parent
+        End While
+        b.PerformClick()
+    End Sub
+
+    ''' <summary>Start form: example, GO, Start, then Calculate on steps 1 to 11.</summary>
+    Public Function RunExample(example As String) As IxdaVo.Design1Steps
+        Ui.Forms.StartupForm.ExamplesComboBox.Text = example
+        Press(Ui.Forms.StartupForm.Button1)
+        Press(Ui.Forms.NewProjectForm.StartButton)
+        Dim d = Ui.Forms.Design1Steps
+        For Each b In {d.CalcButton3, d.CalculateButton2, d.Calc3Command, d.Calc4Command, d.Calc5Command, d.Calc6Command, d.Calc7Command, d.Calc8Command, d.Calc9Command, d.Calc10Command, d.Calc11Command}
+            Press(b)
+        Next
+        Return d
+    End Function
+
+    ''' <summary>
+    ''' The program looks for its files in Application.StartupPath, which under the test host is the
+    ''' host's folder: copies the shipped files there (from the test output) when missing.
+    ''' </summary>
+    Public Function StageBesideExe(ParamArray names As String()) As List(Of String)
+        Dim targets = names.Select(Function(n) Path.Combine(Application.StartupPath, n)).ToList()
+        For i = 0 To names.Length - 1
+            If Not File.Exists(targets(i)) Then File.Copy(Path.Combine(AppContext.BaseDirectory, names(i)), targets(i))
+        Next
+        Return targets
+    End Function
+
+    ''' <summary>Removes what StageBesideExe put into a folder other than the test output.</summary>
+    Public Sub Unstage(files As List(Of String))
+        For Each f In files
+            If Path.GetDirectoryName(f).TrimEnd("/"c, "\"c) <> AppContext.BaseDirectory.TrimEnd("/"c, "\"c) Then File.Delete(f)
+        Next
+    End Sub
+
+    ''' <summary>The grid of the stand-in Excel window with this title.</summary>
+    Public Function SheetGrid(title As String) As DataGridView
+        Dim w = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Text = title AndAlso f.Visible)
+        Return Ui.AllControls(w).OfType(Of DataGridView)().Single()
+    End Function
+
+    ''' <summary>Text shown in a cell given by its address, e.g. "C34".</summary>
+    Public Function Cell(g As DataGridView, address As String) As String
+        Dim row = CInt(address.Substring(1)) - 1
+        Return If(CStr(g.Rows(row).Cells(Asc(address(0)) - Asc("A"c)).Value), "")
+    End Function
+End Module
