@@ -114,6 +114,26 @@ Friend Module DatasheetSteps
         Next
     End Sub
 
+    ''' <summary>
+    ''' Import > Import from MsExcel. Not pressed while the wizard is open: the menu would close it
+    ''' first, and under Mono a closed window whose MdiParent was set in its Load event keeps getting
+    ''' paint messages that fail on the disposed form.
+    ''' </summary>
+    Public Sub OpenImport()
+        If Not Ui.Forms.importxls.Visible Then Ui.Forms.SoftwareMainForm.ImportFromMsExcelToolStripMenuItem.PerformClick()
+    End Sub
+
+    ''' <summary>A dialog handler that types the file name into Mono's open-file dialog and presses Open.</summary>
+    Public Function OpenFile(name As String) As Func(Of Form, Boolean)
+        Return Function(f)
+                   Dim open = Ui.AllControls(f).OfType(Of Button)().FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
+                   If open Is Nothing Then Return False
+                   Ui.AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = name
+                   open.PerformClick()
+                   Return True
+               End Function
+    End Function
+
     ''' <summary>The grid of the stand-in Excel window with this title.</summary>
     Public Function SheetGrid(title As String) As DataGridView
         Dim w = Application.OpenForms.Cast(Of Form)().Last(Function(f) f.Text = title AndAlso f.Visible)
