@@ -12,7 +12,6 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Application
         Private ReadOnly _workbooks As New Workbooks()
         Private ReadOnly _windows As New List(Of Form)
-        Private _visible As Boolean
 
         Public ReadOnly Property Workbooks As Workbooks
             Get
@@ -20,12 +19,8 @@ Namespace Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public Property Visible As Boolean
-            Get
-                Return _visible
-            End Get
+        Public WriteOnly Property Visible As Boolean
             Set(value As Boolean)
-                _visible = value
                 If value AndAlso _workbooks.Last IsNot Nothing Then _windows.Add(SheetWindow.ShowSheet(_workbooks.Last))
             End Set
         End Property
