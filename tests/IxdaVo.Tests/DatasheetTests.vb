@@ -9,44 +9,81 @@ Public Class DatasheetTests
 
     <Fact>
     Public Sub DesignExample1DatasheetAndExcelDatasheetShowTheResults()
-        DatasheetSteps.KeepUnhandled()
+        Dim p As Dictionary(Of String, String) = Nothing
+        Dim d As IxdaVo.Design1Steps = Nothing
+        Export(Sub()
+                   d = DatasheetSteps.RunExample("Example 1 - Oil Exchanger - Design Mode (SI Units)")
+                   DatasheetSteps.Press(d.exportdatasheetbtn)
+               End Sub, "Designrep.xlt - Report1", p)
+        Ui.Run(Sub()
+                   Assert.Equal("Petroleum Oil", p("sfluidname"))
+                   Assert.Equal("91000 kg/h", p("tmassflow"))
+                   Assert.Equal("215 " & d.S_TempUnitCombo.Text, p("stempin"))
+                   Assert.Equal(FormatNumber(2166.053, 3) & " kW", p("duty"))
+                   Assert.Equal(FormatNumber(809.342, 3) & " " & d.HeatTransferCoeff_hi_UnitLabel.Text, p("tcoefficient"))
+                   Assert.Equal(FormatNumber(277.357, 3) & " " & d.CleanUoCalcUnitLabel.Text, p("udesign"))
+                   Assert.Equal(d.T_TotalPRessureDropLabel.Text & " " & d.T_TotalPRessureDropUnitLabel.Text, p("tpressurecalc"))
+                   Assert.Equal("600 mm", p("sid"))
+                   Assert.Equal("120 " & IxdaVo.units.BaffleSpacingUnit, p("bafflespacing"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RatingExample4DatasheetAndExcelDatasheetShowTheResults()
+        Dim p As Dictionary(Of String, String) = Nothing
+        Export(Sub()
+                   Ui.Forms.StartupForm.ExamplesComboBox.Text = "Example 4 - Water Exchanger - Rating Mode (SI Units)"
+                   DatasheetSteps.Press(Ui.Forms.StartupForm.Button1)
+                   DatasheetSteps.Press(Ui.Forms.NewProjectForm.StartButton)
+                   Dim r = Ui.Forms.rate
+                   For Each b In {r.Calculate2Button, r.Calculate3Button, r.Calculate4Button, r.Button12}
+                       DatasheetSteps.Press(b)
+                   Next
+               End Sub, "Designrep.xltx - Report1", p)
+        Assert.Equal("Distilled water", p("sfluidname"))
+        Assert.Equal("140000 kg/h", p("tmassflow"))
+        Assert.Equal("35 'C", p("stempin"))
+        Assert.Equal(FormatNumber(928.5, 3) & " kW", p("duty"))
+        Assert.Equal(FormatNumber(4810.799, 3) & " W/m2'K", p("tcoefficient"))
+        Assert.Equal(FormatNumber(1577.689, 3) & " W/m2'K", p("udesign"))
+        Assert.Equal("22.920 mm", p("tid"))
+        Assert.Equal("25%", p("cut"))
+    End Sub
+
+    ''' <summary>
+    ''' Runs the project to its Export to Datasheet form, shows the Datasheet and hands back its
+    ''' parameters, then makes the MsExcel Datasheet as .xlsx and as .xls (whose window is titled
+    ''' xlsTitle) and checks that Report1 holds the same values; the templates stay unchanged.
+    ''' </summary>
+    Private Sub Export(toExportForm As Action, xlsTitle As String, ByRef p As Dictionary(Of String, String))
+        DatasheetSteps.GuardMono()
         Dim staged = DatasheetSteps.StageBesideExe("Designrep.xltx", "Designrep.xlt")
         Try
             Dim before = staged.Select(Function(f) File.ReadAllBytes(f)).ToList()
-            Ui.Run(Sub()
-                       Dim d = DatasheetSteps.RunExample("Example 1 - Oil Exchanger - Design Mode (SI Units)")
-                       DatasheetSteps.Press(d.exportdatasheetbtn)
-                       Dim x = Ui.Forms.exportdatasheet
-                       x.S_MolWtTextBox.Text = "170"
-                       x.commentstxt.Text = "Test remark"
-                       DatasheetSteps.Press(x.exportdatasheetbtn)
-                       Dim p = Ui.AllControls(Ui.Forms.datasheet1).OfType(Of ListView)().Single().Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
-                       Assert.Equal(88, p.Count)
-                       Assert.Equal("Company name", p("mycompany"))
-                       Assert.Equal("Petroleum Oil", p("sfluidname"))
-                       Assert.Equal("91000 kg/h", p("tmassflow"))
-                       Assert.Equal("215 " & d.S_TempUnitCombo.Text, p("stempin"))
-                       Assert.Equal(FormatNumber(2166.053, 3) & " kW", p("duty"))
-                       Assert.Equal(FormatNumber(809.342, 3) & " " & d.HeatTransferCoeff_hi_UnitLabel.Text, p("tcoefficient"))
-                       Assert.Equal(FormatNumber(277.357, 3) & " " & d.CleanUoCalcUnitLabel.Text, p("udesign"))
-                       Assert.Equal(d.T_TotalPRessureDropLabel.Text & " " & d.T_TotalPRessureDropUnitLabel.Text, p("tpressurecalc"))
-                       Assert.Equal("600 mm", p("sid"))
-                       Assert.Equal("120 " & IxdaVo.units.BaffleSpacingUnit, p("bafflespacing"))
-                       Assert.Equal("Test remark", p("comments"))
-
-                       For Each xls In {False, True}
-                           x.xlsRadioButton.Checked = xls
-                           x.xlsxRadioButton.Checked = Not xls
-                           DatasheetSteps.Press(x.Commandexportxls)
-                           Dim g = DatasheetSteps.SheetGrid(If(xls, "Designrep.xlt - Report1", "Designrep.xltx - Report1"))
-                           For i = 0 To SameValues.GetLength(0) - 1
-                               Assert.Equal(p(SameValues(i, 1)), DatasheetSteps.Cell(g, SameValues(i, 0)))
+            p = Ui.Run(Function()
+                           toExportForm()
+                           Dim x = Ui.Forms.exportdatasheet
+                           x.S_MolWtTextBox.Text = "170"
+                           x.commentstxt.Text = "Test remark"
+                           DatasheetSteps.Press(x.exportdatasheetbtn)
+                           Dim shown = Ui.AllControls(Ui.Forms.datasheet1).OfType(Of ListView)().Single().Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
+                           Assert.Equal(88, shown.Count)
+                           Assert.Equal("Company name", shown("mycompany"))
+                           Assert.Equal("Test remark", shown("comments"))
+                           For Each xls In {False, True}
+                               x.xlsRadioButton.Checked = xls
+                               x.xlsxRadioButton.Checked = Not xls
+                               DatasheetSteps.Press(x.Commandexportxls)
+                               Dim g = DatasheetSteps.SheetGrid(If(xls, xlsTitle, "Designrep.xltx - Report1"))
+                               For i = 0 To SameValues.GetLength(0) - 1
+                                   Assert.Equal(shown(SameValues(i, 1)), DatasheetSteps.Cell(g, SameValues(i, 0)))
+                               Next
+                               Assert.Equal("Shell side coefficient (ho)", DatasheetSteps.Cell(g, "A34"))
+                               Assert.Equal("Baffle spacing", DatasheetSteps.Cell(g, "A53"))
+                               g.FindForm().Close()
                            Next
-                           Assert.Equal("Shell side coefficient (ho)", DatasheetSteps.Cell(g, "A34"))
-                           Assert.Equal("Baffle spacing", DatasheetSteps.Cell(g, "A53"))
-                           g.FindForm().Close()
-                       Next
-                   End Sub)
+                           Return shown
+                       End Function)
             Assert.Equal(before, staged.Select(Function(f) File.ReadAllBytes(f)).ToList())
         Finally
             DatasheetSteps.Unstage(staged)
@@ -56,22 +93,37 @@ End Class
 
 ''' <summary>Steps shared by the datasheet and import tests.</summary>
 Friend Module DatasheetSteps
-    Private _keeping As Boolean
+    Private _guarded As Boolean
 
     ''' <summary>
-    ''' Under Mono an exception left unhandled in a UI event (the test host aborts the UI thread when
-    ''' it ends) calls Application.Exit, whose closing event on the main form calls it again until
-    ''' the stack overflows. Keeps such exceptions in Ui.Messages instead; the abort is dropped.
+    ''' Two Mono faults the shared program meets, guarded once: an exception left unhandled in a UI
+    ''' event (the test host aborts the UI thread when it ends) calls Application.Exit, whose closing
+    ''' event on the main form calls it again until the stack overflows, so such exceptions are kept
+    ''' in Ui.Messages (the abort is dropped); and a form whose MdiParent is set in its Load event
+    ''' leaves a window behind that, once the form is closed, keeps getting paint messages for the
+    ''' disposed form, so that window is destroyed.
     ''' </summary>
-    Public Sub KeepUnhandled()
+    Public Sub GuardMono()
         Ui.Run(Sub()
-                   If _keeping Then Return
-                   _keeping = True
+                   If _guarded Then Return
+                   _guarded = True
                    AddHandler Application.ThreadException, Sub(s, e)
                                                                If Not TypeOf e.Exception Is Threading.ThreadAbortException Then Ui.Messages.Add("Unhandled: " & e.Exception.ToString())
                                                            End Sub
+                   Application.AddMessageFilter(New DisposedWindowFilter())
                End Sub)
     End Sub
+
+    Private Class DisposedWindowFilter
+        Implements IMessageFilter
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Dim c = Control.FromHandle(m.HWnd)
+            If c Is Nothing OrElse Not c.IsDisposed Then Return False
+            Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("DestroyWindow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {m.HWnd})
+            Return True
+        End Function
+    End Class
 
     ''' <summary>Selects the tab pages holding the button, as a user would, then clicks it.</summary>
     Public Sub Press(b As Button)
@@ -112,15 +164,6 @@ Friend Module DatasheetSteps
         For Each f In files
             If Path.GetDirectoryName(f).TrimEnd("/"c, "\"c) <> AppContext.BaseDirectory.TrimEnd("/"c, "\"c) Then File.Delete(f)
         Next
-    End Sub
-
-    ''' <summary>
-    ''' Import > Import from MsExcel. Not pressed while the wizard is open: the menu would close it
-    ''' first, and under Mono a closed window whose MdiParent was set in its Load event keeps getting
-    ''' paint messages that fail on the disposed form.
-    ''' </summary>
-    Public Sub OpenImport()
-        If Not Ui.Forms.importxls.Visible Then Ui.Forms.SoftwareMainForm.ImportFromMsExcelToolStripMenuItem.PerformClick()
     End Sub
 
     ''' <summary>A dialog handler that types the file name into Mono's open-file dialog and presses Open.</summary>

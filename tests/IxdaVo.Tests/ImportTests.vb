@@ -3,7 +3,7 @@ Imports NPOI.SS.UserModel
 Public Class ImportTests
     <Fact>
     Public Sub ImportFillsTheBoxesFromXlsxAndXls()
-        DatasheetSteps.KeepUnhandled()
+        DatasheetSteps.GuardMono()
         For Each ext In {".xlsx", ".xls"}
             Dim file = Path.Combine(Path.GetTempPath(), "import-test" & ext)
             Dim wb As IWorkbook = If(ext = ".xls", CType(New NPOI.HSSF.UserModel.HSSFWorkbook(), IWorkbook), New NPOI.XSSF.UserModel.XSSFWorkbook())
@@ -17,7 +17,7 @@ Public Class ImportTests
             End Using
             Ui.DialogHandlers.Add(DatasheetSteps.OpenFile(file))
             Try
-                Ui.Run(Sub() DatasheetSteps.OpenImport())
+                Ui.Run(Sub() Ui.Forms.SoftwareMainForm.ImportFromMsExcelToolStripMenuItem.PerformClick())
                 Ui.Run(Sub() DatasheetSteps.Press(Ui.Forms.importxls.importbrowseButton))
                 Ui.Run(Sub()
                            Dim f = Ui.Forms.importxls
@@ -46,12 +46,12 @@ Public Class ImportTests
 
     <Fact>
     Public Sub CellReferencesRoundTripThroughCellrefDat()
-        DatasheetSteps.KeepUnhandled()
+        DatasheetSteps.GuardMono()
         Dim dat = Path.Combine(Application.StartupPath, "cellref.dat")
         Try
             Ui.TakeMessages()
             Ui.Run(Sub()
-                       DatasheetSteps.OpenImport()
+                       Ui.Forms.SoftwareMainForm.ImportFromMsExcelToolStripMenuItem.PerformClick()
                        Dim f = Ui.Forms.importxls
                        f.FileTextBox.Text = "/tmp/book.xlsx"
                        f.SheetnameTextBox.Text = "Sheet1"
