@@ -15,7 +15,8 @@ Public Class ImportTests
             Using fs As New FileStream(file, FileMode.Create)
                 wb.Write(fs)
             End Using
-            Ui.DialogHandlers.Add(DatasheetSteps.OpenFile(file))
+            Dim browse = DatasheetSteps.OpenFile(file)
+            Ui.DialogHandlers.Add(browse)
             Try
                 Ui.Run(Sub() Ui.Forms.SoftwareMainForm.ImportFromMsExcelToolStripMenuItem.PerformClick())
                 Ui.Run(Sub() DatasheetSteps.Press(Ui.Forms.importxls.importbrowseButton))
@@ -37,7 +38,7 @@ Public Class ImportTests
                            Assert.Equal("", f.B_KTextBox.Text)
                        End Sub)
             Finally
-                Ui.DialogHandlers.Clear()
+                Ui.DialogHandlers.Remove(browse)
                 IO.File.Delete(file)
             End Try
         Next
