@@ -20,6 +20,8 @@ Public Class UnitConverter
 
     Private Sub UnitConverter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = SoftwareMainForm
+        ' Load can run again when the MDI parent is set; the lists are filled once.
+        If UnitNames.Count > 0 Then Exit Sub
 
         ' Sizes in SI units; ton is the metric tonne, ton/yd3 uses the short ton of 2000 lb.
         Const lb = 0.45359237, ft = 0.3048, inch = 0.0254, yd = 0.9144, mile = 1609.344
