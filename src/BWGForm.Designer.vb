@@ -40,9 +40,9 @@ Partial Class BWGForm
         Me.GroupBox1.Controls.Add(Me.DataGridView1)
         Me.GroupBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 12)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 6)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(330, 542)
+        Me.GroupBox1.Size = New System.Drawing.Size(330, 355)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Birmingham Wire Gauge (BWG) - Tube Wall Thickness"
@@ -74,7 +74,7 @@ Partial Class BWGForm
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Size = New System.Drawing.Size(318, 517)
+        Me.DataGridView1.Size = New System.Drawing.Size(318, 330)
         Me.DataGridView1.TabIndex = 0
         '
         'BWGColumn
@@ -87,7 +87,7 @@ Partial Class BWGForm
         '
         'InchColumn
         '
-        Me.InchColumn.HeaderText = "Wall Thickness (in)"
+        Me.InchColumn.HeaderText = "Thickness (in)"
         Me.InchColumn.Name = "InchColumn"
         Me.InchColumn.ReadOnly = True
         Me.InchColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
@@ -95,7 +95,7 @@ Partial Class BWGForm
         '
         'MmColumn
         '
-        Me.MmColumn.HeaderText = "Wall Thickness (mm)"
+        Me.MmColumn.HeaderText = "Thickness (mm)"
         Me.MmColumn.Name = "MmColumn"
         Me.MmColumn.ReadOnly = True
         Me.MmColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
@@ -104,7 +104,7 @@ Partial Class BWGForm
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 566)
+        Me.Label1.Location = New System.Drawing.Point(12, 373)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(220, 13)
         Me.Label1.TabIndex = 1
@@ -113,7 +113,7 @@ Partial Class BWGForm
         'Button1
         '
         Me.Button1.Image = My.Resources.Resources.cross
-        Me.Button1.Location = New System.Drawing.Point(292, 560)
+        Me.Button1.Location = New System.Drawing.Point(292, 367)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(50, 26)
         Me.Button1.TabIndex = 2
@@ -125,7 +125,7 @@ Partial Class BWGForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.SeaShell
-        Me.ClientSize = New System.Drawing.Size(354, 594)
+        Me.ClientSize = New System.Drawing.Size(354, 401)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.GroupBox1)

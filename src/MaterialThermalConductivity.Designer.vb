@@ -41,9 +41,9 @@ Partial Class MaterialThermalConductivity
         Me.GroupBox1.Controls.Add(Me.DataGridView1)
         Me.GroupBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GroupBox1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(128, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer))
-        Me.GroupBox1.Location = New System.Drawing.Point(12, 12)
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 6)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(450, 376)
+        Me.GroupBox1.Size = New System.Drawing.Size(450, 347)
         Me.GroupBox1.TabIndex = 0
         Me.GroupBox1.TabStop = False
         Me.GroupBox1.Text = "Thermal Conductivity of Construction Materials"
@@ -75,7 +75,7 @@ Partial Class MaterialThermalConductivity
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Size = New System.Drawing.Size(438, 351)
+        Me.DataGridView1.Size = New System.Drawing.Size(438, 322)
         Me.DataGridView1.TabIndex = 0
         '
         'MaterialColumn
@@ -86,28 +86,28 @@ Partial Class MaterialThermalConductivity
         Me.MaterialColumn.Name = "MaterialColumn"
         Me.MaterialColumn.ReadOnly = True
         Me.MaterialColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.MaterialColumn.Width = 200
+        Me.MaterialColumn.Width = 230
         '
         'SIColumn
         '
-        Me.SIColumn.HeaderText = "Thermal Conductivity (W/m.K)"
+        Me.SIColumn.HeaderText = "W/m.K"
         Me.SIColumn.Name = "SIColumn"
         Me.SIColumn.ReadOnly = True
         Me.SIColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.SIColumn.Width = 110
+        Me.SIColumn.Width = 90
         '
         'USColumn
         '
-        Me.USColumn.HeaderText = "Thermal Conductivity (Btu/ft.h.F)"
+        Me.USColumn.HeaderText = "Btu/ft.h.F"
         Me.USColumn.Name = "USColumn"
         Me.USColumn.ReadOnly = True
         Me.USColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.USColumn.Width = 110
+        Me.USColumn.Width = 90
         '
         'Label1
         '
         Me.Label1.AutoSize = True
-        Me.Label1.Location = New System.Drawing.Point(12, 400)
+        Me.Label1.Location = New System.Drawing.Point(12, 366)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(240, 13)
         Me.Label1.TabIndex = 1
@@ -116,7 +116,7 @@ Partial Class MaterialThermalConductivity
         'Button1
         '
         Me.Button1.Image = My.Resources.Resources.cross
-        Me.Button1.Location = New System.Drawing.Point(412, 394)
+        Me.Button1.Location = New System.Drawing.Point(412, 360)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(50, 26)
         Me.Button1.TabIndex = 2
@@ -128,7 +128,7 @@ Partial Class MaterialThermalConductivity
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.SeaShell
-        Me.ClientSize = New System.Drawing.Size(474, 428)
+        Me.ClientSize = New System.Drawing.Size(474, 394)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.GroupBox1)

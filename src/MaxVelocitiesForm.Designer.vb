@@ -86,7 +86,7 @@ Partial Class MaxVelocitiesForm
         Me.ServiceColumn.Name = "ServiceColumn"
         Me.ServiceColumn.ReadOnly = True
         Me.ServiceColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.ServiceColumn.Width = 230
+        Me.ServiceColumn.Width = 250
         '
         'SIColumn
         '
@@ -94,7 +94,7 @@ Partial Class MaxVelocitiesForm
         Me.SIColumn.Name = "SIColumn"
         Me.SIColumn.ReadOnly = True
         Me.SIColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.SIColumn.Width = 110
+        Me.SIColumn.Width = 100
         '
         'USColumn
         '
@@ -102,7 +102,7 @@ Partial Class MaxVelocitiesForm
         Me.USColumn.Name = "USColumn"
         Me.USColumn.ReadOnly = True
         Me.USColumn.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
-        Me.USColumn.Width = 110
+        Me.USColumn.Width = 100
         '
         'Label1
         '

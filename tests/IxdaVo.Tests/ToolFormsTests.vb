@@ -38,6 +38,7 @@ Public Class ToolFormsTests
                                   Assert.Same(Ui.MainForm, Ui.Forms.BWGForm.MdiParent)
                                   Return Rows(Ui.Forms.BWGForm.DataGridView1)
                               End Function)
+        Assert.Equal(21, rowsSeen.Count)
         Assert.Contains("13|0.095|2.413", rowsSeen)
         Assert.Contains("16|0.065|1.651", rowsSeen)
     End Sub
@@ -83,6 +84,7 @@ Public Class ToolFormsTests
 
     <Fact>
     Public Sub UnitConverterFromUnitsMenuConvertsFormatsAndIgnoresNonNumbers()
+        Ui.TakeMessages()
         Ui.Run(Sub()
                    Main().UnitsConverterToolStripMenuItem.PerformClick()
                    Assert.True(Ui.Forms.UnitConverter.Visible)
@@ -99,6 +101,7 @@ Public Class ToolFormsTests
                    Assert.Equal("", Convert("Mass", "", "lb", "kg"))
                    Assert.Equal("", Convert("Mass", "abc", "lb", "kg"))
                End Sub)
+        Assert.Empty(Ui.TakeMessages())
     End Sub
 
     <Fact>
