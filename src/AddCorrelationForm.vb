@@ -162,10 +162,10 @@ Public Class AddCorrelationForm
         On Error Resume Next
         ' Example: C 0.5, n 0.6, m 0.3, k 0 shows "Nu = 0.5 * [Re^0.6] * [Pr^0.3]"; k 0.14 appends
         ' " * [u/uw]^0.14".
-        If DataGridView1.SelectedRows.Item(0).Cells(4).Value = 0 Then
-            Me.CorrelationLabel.Text = DataGridView1.SelectedRows.Item(0).Cells(0).Value & vbCrLf & "Nu = " & DataGridView1.SelectedRows.Item(0).Cells(1).Value & " * [Re^" & DataGridView1.SelectedRows.Item(0).Cells(2).Value & "] * [Pr^" & DataGridView1.SelectedRows.Item(0).Cells(3).Value & "]"
+        If DataGridView1.Rows(e.RowIndex).Cells(4).Value = 0 Then
+            Me.CorrelationLabel.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value & vbCrLf & "Nu = " & DataGridView1.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & DataGridView1.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & DataGridView1.Rows(e.RowIndex).Cells(3).Value & "]"
         Else
-            Me.CorrelationLabel.Text = DataGridView1.SelectedRows.Item(0).Cells(0).Value & vbCrLf & "Nu = " & DataGridView1.SelectedRows.Item(0).Cells(1).Value & " * [Re^" & DataGridView1.SelectedRows.Item(0).Cells(2).Value & "] * [Pr^" & DataGridView1.SelectedRows.Item(0).Cells(3).Value & "]" & " * [u/uw]^" & DataGridView1.SelectedRows.Item(0).Cells(4).Value
+            Me.CorrelationLabel.Text = DataGridView1.Rows(e.RowIndex).Cells(0).Value & vbCrLf & "Nu = " & DataGridView1.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & DataGridView1.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & DataGridView1.Rows(e.RowIndex).Cells(3).Value & "]" & " * [u/uw]^" & DataGridView1.Rows(e.RowIndex).Cells(4).Value
         End If
 
     End Sub

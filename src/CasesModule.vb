@@ -201,7 +201,7 @@ Module CasesModule
         n.Rows(15).Cells(m).Value = ""
 
         n.Rows(16).Cells(m).Value = Design1Steps.T_FluidNameText.Text
-        n.Rows(17).Cells(m).Value = Design1Steps.S_PhaseCombo.Text
+        n.Rows(17).Cells(m).Value = Design1Steps.T_PhaseCombo.Text
         n.Rows(18).Cells(m).Value = Design1Steps.T_T1Text.Text & " " & Design1Steps.T_TempUnitCombo.Text
         n.Rows(19).Cells(m).Value = Design1Steps.T_T2Text.Text & " " & Design1Steps.T_TempUnitCombo.Text
         n.Rows(20).Cells(m).Value = Design1Steps.T_AverageTempLabel.Text & " " & Design1Steps.T_TempUnitCombo.Text
@@ -354,7 +354,7 @@ Module CasesModule
         n.Rows(106).Cells(m).Value = Design1Steps.S_NozzleThicknessLabel.Text & " " & Design1Steps.S_NozzleThicknessUnitLabel.Text
 
         n.Rows(107).Cells(m).Value = "Tube side"
-        n.Rows(108).Cells(m).Value = Design1Steps.MaterialConstructionTextbox.Text
+        n.Rows(108).Cells(m).Value = Design1Steps.T_MaterialConstructionTextbox.Text
         n.Rows(109).Cells(m).Value = Design1Steps.T_PErmissibleStressTextbox.Text & " " & units.StressUnit
         n.Rows(110).Cells(m).Value = Design1Steps.T_CorrosionAllowanceTextbox.Text & " " & Design1Steps.T_CorrosionAllowanceUnitLabel.Text
         n.Rows(111).Cells(m).Value = Design1Steps.T_WorkingPressureTextbox.Text & " " & Design1Steps.T_WorkingPressureUnitLabel.Text
@@ -517,7 +517,7 @@ Module CasesModule
         dg.Rows(63).Cells(caseno).Value = rate.T_PressureDropLabel.Text & " " & units.PressureUnit1
         dg.Rows(64).Cells(caseno).Value = rate.T_MaxPDLabel.Text & " " & units.PressureUnit1
         dg.Rows(65).Cells(caseno).Value = rate.S_PressureDropLabel.Text & " " & units.PressureUnit1
-        dg.Rows(66).Cells(caseno).Value = rate.T_MaxPDLabel.Text & " " & units.PressureUnit1
+        dg.Rows(66).Cells(caseno).Value = rate.S_MaxPDLabel.Text & " " & units.PressureUnit1
 
         ' The rate case is listed in the same CasesForm.ComboBox2 as design cases, by its column
         ' name.
@@ -642,7 +642,7 @@ Module CasesModule
         n.Rows(15).Cells(caseno).Value = ""
 
         n.Rows(16).Cells(caseno).Value = Design1Steps.T_FluidNameText.Text                                'tube fluid name
-        n.Rows(17).Cells(caseno).Value = Design1Steps.S_PhaseCombo.Text                                   'tube state
+        n.Rows(17).Cells(caseno).Value = Design1Steps.T_PhaseCombo.Text                                   'tube state
         n.Rows(18).Cells(caseno).Value = Design1Steps.T_T1Text.Text & " " & Design1Steps.T_TempUnitCombo.Text   ' tube temperature from
         n.Rows(19).Cells(caseno).Value = Design1Steps.T_T2Text.Text & " " & Design1Steps.T_TempUnitCombo.Text ' tube temperature to
         n.Rows(20).Cells(caseno).Value = Design1Steps.T_AverageTempLabel.Text & " " & Design1Steps.T_TempUnitCombo.Text '  avg. temp
@@ -786,7 +786,7 @@ Module CasesModule
         n.Rows(106).Cells(caseno).Value = Design1Steps.S_NozzleThicknessLabel.Text & " " & Design1Steps.S_NozzleThicknessUnitLabel.Text
 
         n.Rows(107).Cells(caseno).Value = "Tube side"
-        n.Rows(108).Cells(caseno).Value = Design1Steps.MaterialConstructionTextbox.Text
+        n.Rows(108).Cells(caseno).Value = Design1Steps.T_MaterialConstructionTextbox.Text
         n.Rows(109).Cells(caseno).Value = Design1Steps.T_PErmissibleStressTextbox.Text & " " & units.StressUnit
         n.Rows(110).Cells(caseno).Value = Design1Steps.T_CorrosionAllowanceTextbox.Text & " " & Design1Steps.T_CorrosionAllowanceUnitLabel.Text
         n.Rows(111).Cells(caseno).Value = Design1Steps.T_WorkingPressureTextbox.Text & " " & Design1Steps.T_WorkingPressureUnitLabel.Text
@@ -924,7 +924,7 @@ Module CasesModule
         dg.Rows(63).Cells(caseno).Value = rate.T_PressureDropLabel.Text & " " & units.PressureUnit1
         dg.Rows(64).Cells(caseno).Value = rate.T_MaxPDLabel.Text & " " & units.PressureUnit1
         dg.Rows(65).Cells(caseno).Value = rate.S_PressureDropLabel.Text & " " & units.PressureUnit1
-        dg.Rows(66).Cells(caseno).Value = rate.T_MaxPDLabel.Text & " " & units.PressureUnit1
+        dg.Rows(66).Cells(caseno).Value = rate.S_MaxPDLabel.Text & " " & units.PressureUnit1
 
         Return Nothing
     End Function

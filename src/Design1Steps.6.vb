@@ -45,7 +45,7 @@ Partial Public Class Design1Steps
                 .Columns(2).Visible = False
                 .Columns(3).Visible = False
                 .Columns(4).Visible = False
-                ' Selecting row 0 gives SelectedRows(0) a row to read once the list is loaded.
+                ' Selecting row 0 marks the first correlation once the list is loaded.
                 If .RowCount > 0 Then .Rows(0).Selected = True
             End With
         Catch ex As Exception
@@ -70,10 +70,10 @@ Partial Public Class Design1Steps
         End If
         ' Cell 4 is the exponent on u/uw. When it is 0, that term is left out of the text. For
         ' example, a row "Name,0.023,0.8,0.4,0" shows "Nu = 0.023 * [Re^0.8] * [Pr^0.4]".
-        If TCorr2DataGridView.SelectedRows(0).Cells(4).Value = 0 Then
-            T_CorrelationDescLabel.Text = TCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf & "Nu = " & TCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & TCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]"
+        If TCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value = 0 Then
+            T_CorrelationDescLabel.Text = TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf & "Nu = " & TCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]"
         Else
-            T_CorrelationDescLabel.Text = TCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf & "Nu = " & TCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & TCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]" & " * [u/uw]^" & TCorr2DataGridView.SelectedRows(0).Cells(4).Value
+            T_CorrelationDescLabel.Text = TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf & "Nu = " & TCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]" & " * [u/uw]^" & TCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value
         End If
         T_NuTextBox.Enabled = False
         JhLabel.Visible = False
@@ -87,12 +87,12 @@ Partial Public Class Design1Steps
             ViscosityWall = CDbl(T_ViscWTextBox.Text)
             ' The correlation is looked up by its name in cell 0, so names must be unique in the
             ' file.
-            NuValue = CDbl(Calculate_User_Correlation(TCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, False, ReynoldsNumber, PrNumber, viscosity, ViscosityWall))
+            NuValue = CDbl(Calculate_User_Correlation(TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, False, ReynoldsNumber, PrNumber, viscosity, ViscosityWall))
 
         Else
             ' Both viscosities are passed as 1.0. The wall-viscosity box is never read here, so
             ' blank or invalid text in it does not matter.
-            NuValue = CDbl(Calculate_User_Correlation(TCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, True, ReynoldsNumber, PrNumber, 1.0, 1.0))
+            NuValue = CDbl(Calculate_User_Correlation(TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, ReynoldsNumber, PrNumber, 1.0, 1.0))
         End If
         ' The Nu is shown to three decimals.
         T_NuTextBox.Text = FormatNumber(NuValue, 3)
@@ -149,10 +149,10 @@ Partial Public Class Design1Steps
         If ShellSideCorrelationListBox.SelectedIndex <> -1 Then
             ShellSideCorrelationListBox.ClearSelected()
         End If
-        If SCorr2DataGridView.SelectedRows(0).Cells(4).Value = 0 Then
-            S_correlationdesctextLabel.Text = SCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf & "Nu = " & SCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & SCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]"
+        If SCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value = 0 Then
+            S_correlationdesctextLabel.Text = SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf & "Nu = " & SCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]"
         Else
-            S_correlationdesctextLabel.Text = SCorr2DataGridView.SelectedRows(0).Cells(0).Value & vbCrLf & "Nu = " & SCorr2DataGridView.SelectedRows(0).Cells(1).Value & " * [Re^" & SCorr2DataGridView.SelectedRows(0).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.SelectedRows(0).Cells(3).Value & "]" & " * [u/uw]^" & SCorr2DataGridView.SelectedRows(0).Cells(4).Value
+            S_correlationdesctextLabel.Text = SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value & vbCrLf & "Nu = " & SCorr2DataGridView.Rows(e.RowIndex).Cells(1).Value & " * [Re^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(2).Value & "] * [Pr^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(3).Value & "]" & " * [u/uw]^" & SCorr2DataGridView.Rows(e.RowIndex).Cells(4).Value
         End If
         S_NuTextBox.Enabled = False
         S_JhLabel.Visible = False
@@ -161,13 +161,11 @@ Partial Public Class Design1Steps
         SviscosityBulk = CDbl(S_ViscText.Text)
         SReynoldsNumber = CDbl(S_ReLabel.Text)
         SPrandtl = CDbl(SPrLabel.Text)
-        ' This branch is chosen by T_IgnoreViscWCheckBox, the same box the tube-side handler
-        ' reads.
-        If T_IgnoreViscWCheckBox.Checked = False Then
+        If S_IgnoreViscWCheckBox.Checked = False Then
             SviscosityWall = CDbl(S_ViscWTextBox.Text)
-            SNuValue = CDbl(Calculate_User_Correlation(SCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, False, SReynoldsNumber, SPrandtl, SviscosityBulk, SviscosityWall))
+            SNuValue = CDbl(Calculate_User_Correlation(SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, False, SReynoldsNumber, SPrandtl, SviscosityBulk, SviscosityWall))
         Else
-            SNuValue = CDbl(Calculate_User_Correlation(SCorr2DataGridView.SelectedRows(0).Cells(0).Value.ToString, True, SReynoldsNumber, SPrandtl, 1.0, 1.0))
+            SNuValue = CDbl(Calculate_User_Correlation(SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, SReynoldsNumber, SPrandtl, 1.0, 1.0))
         End If
         S_NuTextBox.Text = FormatNumber(SNuValue, 3)
     End Sub

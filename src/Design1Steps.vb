@@ -2,7 +2,7 @@ Imports System.IO
 Partial Public Class Design1Steps
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_hexdesign__Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_hexdesign__Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any failing statement is skipped silently, so a missing grid column or an unreadable
         ' file leaves the form partly set up with no message.
         On Error Resume Next

@@ -36,6 +36,9 @@ Public Class NewProjectForm
         ' MyFileTypeIsDesign records which one was chosen.
         If RatingMode = False Then
             MyFileTypeIsDesign = True
+            ' The parent is set before the form is shown: set only in its Load, the window shown
+            ' first is left behind, and once the form is closed its paint ends the program.
+            Design1Steps.MdiParent = SoftwareMainForm
             Design1Steps.Visible = True
             Design1Steps.BringToFront()
             StartupForm.SendToBack()

@@ -35,7 +35,7 @@ Module UserCorrelationsModule
 
          For Each nutext In File.ReadAllLines(file_name)
 
-            If nutext.StartsWith(Corr_name) = True Then
+            If nutext.Split(",")(0) = Corr_name Then
                ColumnValues = nutext.Split(",")
                C = ColumnValues(1).ToString
                n = ColumnValues(2).ToString

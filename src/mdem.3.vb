@@ -16,9 +16,9 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        ' Date.Today and the plain numbers below become strings through implicit conversion in the
-        ' current culture, so 45.57 shows as "45,57" where the comma is the decimal separator.
-        NewProjectForm.DateTextbox.Text = Date.Today
+        ' The plain numbers below become strings through implicit conversion in the current
+        ' culture, so 45.57 shows as "45,57" where the comma is the decimal separator.
+        NewProjectForm.DateTextbox.Value = Date.Today
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Design Example - English Units"
         NewProjectForm.RevisionTextbox.Text = "XX"

@@ -15,9 +15,7 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        ' The date is converted to text with the current culture, so its format follows the
-        ' machine's regional settings.
-        NewProjectForm.DateTextbox.Text = System.DateTime.Today
+        NewProjectForm.DateTextbox.Value = System.DateTime.Today
 
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Design Example - SI Units"

@@ -61,8 +61,7 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        ' The date text uses the current culture's short date format.
-        NewProjectForm.DateTextbox.Text = Date.Today
+        NewProjectForm.DateTextbox.Value = Date.Today
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
         NewProjectForm.DescriptionTextbox.Text = "Demo Design Example - SI Units"
         NewProjectForm.RevisionTextbox.Text = "XX"
