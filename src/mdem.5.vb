@@ -15,8 +15,6 @@ Partial Module mdem
         NewProjectForm.ProjectNameTextbox.Text = "Software Demonstration"
         NewProjectForm.EngineerTextbox.Text = "Engineer"
         NewProjectForm.ProjectNumberTextBox.Text = "PXXXXXX"
-        ' The date is converted to text with the current culture, so its format follows the
-        ' machine's regional settings.
         NewProjectForm.DateTextbox.Value = System.DateTime.Today
 
         NewProjectForm.ItemTagTextbox.Text = "HEXXX-XX"
