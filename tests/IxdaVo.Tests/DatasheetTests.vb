@@ -56,75 +56,38 @@ Public Class DatasheetTests
     ''' xlsTitle) and checks that Report1 holds the same values; the templates stay unchanged.
     ''' </summary>
     Private Sub Export(toExportForm As Action, xlsTitle As String, ByRef p As Dictionary(Of String, String))
-        DatasheetSteps.GuardMono()
-        Dim staged = DatasheetSteps.StageBesideExe("Designrep.xltx", "Designrep.xlt")
-        Try
-            Dim before = staged.Select(Function(f) File.ReadAllBytes(f)).ToList()
-            p = Ui.Run(Function()
-                           toExportForm()
-                           Dim x = Ui.Forms.exportdatasheet
-                           x.S_MolWtTextBox.Text = "170"
-                           x.commentstxt.Text = "Test remark"
-                           DatasheetSteps.Press(x.exportdatasheetbtn)
-                           Dim shown = Ui.AllControls(Ui.Forms.datasheet1).OfType(Of ListView)().Single().Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
-                           Assert.Equal(88, shown.Count)
-                           Assert.Equal("Company name", shown("mycompany"))
-                           Assert.Equal("Test remark", shown("comments"))
-                           For Each xls In {False, True}
-                               x.xlsRadioButton.Checked = xls
-                               x.xlsxRadioButton.Checked = Not xls
-                               DatasheetSteps.Press(x.Commandexportxls)
-                               Dim g = DatasheetSteps.SheetGrid(If(xls, xlsTitle, "Designrep.xltx - Report1"))
-                               For i = 0 To SameValues.GetLength(0) - 1
-                                   Assert.Equal(shown(SameValues(i, 1)), DatasheetSteps.Cell(g, SameValues(i, 0)))
-                               Next
-                               Assert.Equal("Shell side coefficient (ho)", DatasheetSteps.Cell(g, "A34"))
-                               Assert.Equal("Baffle spacing", DatasheetSteps.Cell(g, "A53"))
-                               g.FindForm().Close()
+        Dim staged = {"Designrep.xltx", "Designrep.xlt"}.Select(Function(n) Path.Combine(Application.StartupPath, n)).ToList()
+        Dim before = staged.Select(Function(f) File.ReadAllBytes(f)).ToList()
+        p = Ui.Run(Function()
+                       toExportForm()
+                       Dim x = Ui.Forms.exportdatasheet
+                       x.S_MolWtTextBox.Text = "170"
+                       x.commentstxt.Text = "Test remark"
+                       DatasheetSteps.Press(x.exportdatasheetbtn)
+                       Dim shown = Ui.AllControls(Ui.Forms.datasheet1).OfType(Of ListView)().Single().Items.Cast(Of ListViewItem)().ToDictionary(Function(i) i.Text, Function(i) i.SubItems(1).Text)
+                       Assert.Equal(88, shown.Count)
+                       Assert.Equal("Company name", shown("mycompany"))
+                       Assert.Equal("Test remark", shown("comments"))
+                       For Each xls In {False, True}
+                           x.xlsRadioButton.Checked = xls
+                           x.xlsxRadioButton.Checked = Not xls
+                           DatasheetSteps.Press(x.Commandexportxls)
+                           Dim g = DatasheetSteps.SheetGrid(If(xls, xlsTitle, "Designrep.xltx - Report1"))
+                           For i = 0 To SameValues.GetLength(0) - 1
+                               Assert.Equal(shown(SameValues(i, 1)), DatasheetSteps.Cell(g, SameValues(i, 0)))
                            Next
-                           Return shown
-                       End Function)
-            Assert.Equal(before, staged.Select(Function(f) File.ReadAllBytes(f)).ToList())
-        Finally
-            DatasheetSteps.Unstage(staged)
-        End Try
+                           Assert.Equal("Shell side coefficient (ho)", DatasheetSteps.Cell(g, "A34"))
+                           Assert.Equal("Baffle spacing", DatasheetSteps.Cell(g, "A53"))
+                           g.FindForm().Close()
+                       Next
+                       Return shown
+                   End Function)
+        Assert.Equal(before, staged.Select(Function(f) File.ReadAllBytes(f)).ToList())
     End Sub
 End Class
 
 ''' <summary>Steps shared by the datasheet and import tests.</summary>
 Friend Module DatasheetSteps
-    Private _guarded As Boolean
-
-    ''' <summary>
-    ''' Two Mono faults the shared program meets, guarded once: an exception left unhandled in a UI
-    ''' event (the test host aborts the UI thread when it ends) calls Application.Exit, whose closing
-    ''' event on the main form calls it again until the stack overflows, so such exceptions are kept
-    ''' in Ui.Messages (the abort is dropped); and a form whose MdiParent is set in its Load event
-    ''' leaves a window behind that, once the form is closed, keeps getting paint messages for the
-    ''' disposed form, so that window is destroyed.
-    ''' </summary>
-    Public Sub GuardMono()
-        Ui.Run(Sub()
-                   If _guarded Then Return
-                   _guarded = True
-                   AddHandler Application.ThreadException, Sub(s, e)
-                                                               If Not TypeOf e.Exception Is Threading.ThreadAbortException Then Ui.Messages.Add("Unhandled: " & e.Exception.ToString())
-                                                           End Sub
-                   Application.AddMessageFilter(New DisposedWindowFilter())
-               End Sub)
-    End Sub
-
-    Private Class DisposedWindowFilter
-        Implements IMessageFilter
-
-        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
-            Dim c = Control.FromHandle(m.HWnd)
-            If c Is Nothing OrElse Not c.IsDisposed Then Return False
-            Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("DestroyWindow", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).Invoke(Nothing, New Object() {m.HWnd})
-            Return True
-        End Function
-    End Class
-
     ''' <summary>Selects the tab pages holding the button, as a user would, then clicks it.</summary>
     Public Sub Press(b As Button)
         Dim c As Control = b
@@ -146,25 +109,6 @@ Friend Module DatasheetSteps
         Next
         Return d
     End Function
-
-    ''' <summary>
-    ''' The program looks for its files in Application.StartupPath, which under the test host is the
-    ''' host's folder: copies the shipped files there (from the test output) when missing.
-    ''' </summary>
-    Public Function StageBesideExe(ParamArray names As String()) As List(Of String)
-        Dim targets = names.Select(Function(n) Path.Combine(Application.StartupPath, n)).ToList()
-        For i = 0 To names.Length - 1
-            If Not File.Exists(targets(i)) Then File.Copy(Path.Combine(AppContext.BaseDirectory, names(i)), targets(i))
-        Next
-        Return targets
-    End Function
-
-    ''' <summary>Removes what StageBesideExe put into a folder other than the test output.</summary>
-    Public Sub Unstage(files As List(Of String))
-        For Each f In files
-            If Path.GetDirectoryName(f).TrimEnd("/"c, "\"c) <> AppContext.BaseDirectory.TrimEnd("/"c, "\"c) Then File.Delete(f)
-        Next
-    End Sub
 
     ''' <summary>A dialog handler that types the file name into Mono's open-file dialog and presses Open.</summary>
     Public Function OpenFile(name As String) As Func(Of Form, Boolean)

@@ -3,7 +3,6 @@ Imports NPOI.SS.UserModel
 Public Class ImportTests
     <Fact>
     Public Sub ImportFillsTheBoxesFromXlsxAndXls()
-        DatasheetSteps.GuardMono()
         For Each ext In {".xlsx", ".xls"}
             Dim file = Path.Combine(Path.GetTempPath(), "import-test" & ext)
             Dim wb As IWorkbook = If(ext = ".xls", CType(New NPOI.HSSF.UserModel.HSSFWorkbook(), IWorkbook), New NPOI.XSSF.UserModel.XSSFWorkbook())
@@ -47,7 +46,6 @@ Public Class ImportTests
 
     <Fact>
     Public Sub CellReferencesRoundTripThroughCellrefDat()
-        DatasheetSteps.GuardMono()
         Dim dat = Path.Combine(Application.StartupPath, "cellref.dat")
         Try
             Ui.TakeMessages()

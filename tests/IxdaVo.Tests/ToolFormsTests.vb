@@ -5,23 +5,6 @@ Imports System.Reflection
 ''' program opens it.
 ''' </summary>
 Public Class ToolFormsTests
-    Private Shared _guarded As Boolean
-
-    ''' <summary>
-    ''' Under Mono an exception left unhandled on the UI thread (the test host aborts that thread
-    ''' when it ends) calls Application.Exit, whose closing event on the main window calls it again
-    ''' until the stack overflows; such exceptions are kept in Ui.Messages instead.
-    ''' </summary>
-    Public Sub New()
-        Ui.Run(Sub()
-                   If _guarded Then Return
-                   _guarded = True
-                   AddHandler Application.ThreadException, Sub(s, e)
-                                                               If Not TypeOf e.Exception Is Threading.ThreadAbortException Then Ui.Messages.Add("Unhandled: " & e.Exception.Message)
-                                                           End Sub
-               End Sub)
-    End Sub
-
     Private Shared Function Main() As IxdaVo.SoftwareMainForm
         Return CType(Ui.MainForm, IxdaVo.SoftwareMainForm)
     End Function

@@ -25,6 +25,7 @@ Friend Module Ui
     Private Sub Start()
         SyncLock Messages
             If _marshal IsNot Nothing OrElse _startError IsNot Nothing Then Return
+            StageBesideExe()
             Dim t As New Thread(AddressOf ThreadMain) With {.IsBackground = True}
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
@@ -45,6 +46,10 @@ Friend Module Ui
                                          _marshal = New Control()
                                          _marshal.CreateControl()
                                          Dim h = _marshal.Handle
+                                         AddHandler Application.ThreadException, Sub(s, e)
+                                                                                     If Not TypeOf e.Exception Is ThreadAbortException Then Messages.Add("Unhandled: " & e.Exception.ToString())
+                                                                                 End Sub
+                                         Application.AddMessageFilter(New DisposedWindowFilter())
                                          Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
                                          AddHandler timer.Tick, AddressOf AnswerDialogs
                                          timer.Start()
@@ -56,6 +61,38 @@ Friend Module Ui
             _ready.Set()
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The program reads its files beside the exe (Application.StartupPath), which under the test
+    ''' host is the host's folder: the shipped files are copied there afresh and its folders made.
+    ''' </summary>
+    Private Sub StageBesideExe()
+        For Each name In {"nudata.csv", "Designrep.xltx", "Designrep.xlt"}
+            File.Copy(Path.Combine(AppContext.BaseDirectory, name), Path.Combine(Application.StartupPath, name), True)
+        Next
+        For Each folder In {"Saved_Cases", Path.Combine("UserDB", "Tubes"), Path.Combine("UserDB", "Fluids"), Path.Combine("UserDB", "U")}
+            Directory.CreateDirectory(Path.Combine(Application.StartupPath, folder))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Two Mono faults the shared program meets: an exception left unhandled in a UI event (the
+    ''' test host aborts the UI thread when it ends) calls Application.Exit, whose closing event on
+    ''' the main form calls it again until the stack overflows, so such exceptions are kept in
+    ''' Messages; and a form whose MdiParent is set in its Load event leaves a window behind that,
+    ''' once the form is closed, keeps getting paint messages for the disposed form, so that window
+    ''' is destroyed.
+    ''' </summary>
+    Private Class DisposedWindowFilter
+        Implements IMessageFilter
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Dim c = Control.FromHandle(m.HWnd)
+            If c Is Nothing OrElse Not c.IsDisposed Then Return False
+            Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("DestroyWindow", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {m.HWnd})
+            Return True
+        End Function
+    End Class
 
     Private _answering As Boolean
     Private Sub AnswerDialogs(sender As Object, e As EventArgs)
@@ -87,10 +124,17 @@ Friend Module Ui
 
     ''' <summary>The answer wanted if the box offers it, else its first button's answer.</summary>
     Private Function ButtonFor(f As Form) As DialogResult
-        Dim results = AllControls(f).OfType(Of Button)().Select(Function(b) b.DialogResult).Where(Function(r) r <> DialogResult.None).ToList()
+        Dim results = AllControls(f).OfType(Of Button)().Select(AddressOf ResultOf).Where(Function(r) r <> DialogResult.None).ToList()
         If results.Contains(MessageAnswer) Then Return MessageAnswer
         If MessageAnswer = DialogResult.Yes AndAlso results.Contains(DialogResult.OK) Then Return DialogResult.OK
         Return If(results.Count > 0, results(0), DialogResult.OK)
+    End Function
+
+    ''' <summary>A button's answer: its DialogResult, or the answer its text names (Mono's message box buttons set none).</summary>
+    Private Function ResultOf(b As Button) As DialogResult
+        Dim r As DialogResult
+        If b.DialogResult = DialogResult.None AndAlso [Enum].TryParse(b.Text.Replace("&", ""), r) Then Return r
+        Return b.DialogResult
     End Function
 
     Private Function MessageText(f As Form) As String
