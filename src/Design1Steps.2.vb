@@ -193,9 +193,7 @@ Partial Public Class Design1Steps
     ''' </summary>
     Private Sub Command8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Calc3Command.Click
         Try
-            ' The message counts steps differently from the index passed to RedirectToAns; this
-            ' button sends index 3.
-            If Xp.Value < 28 Then MsgBox("Please click on 'Calculate' button on Step 3 before moving on to Step 4", 16, "Error") : Exit Sub
+            If Xp.Value < 28 Then MsgBox("Please click on 'Calculate' button on Step 4 before moving on to Step 5", 16, "Error") : Exit Sub
             RedirectToAns(StartupForm.ExamplesComboBox.Text, 3)
             Xp.Value = 36
 
@@ -340,6 +338,7 @@ Partial Public Class Design1Steps
             ' With cases enabled, finishing this step unlocks the controls for saving the result
             ' as a case.
             If CasesOn = True Then
+                AddCaseButtonForm.Visible = True
                 AddCaseButtonForm.BringToFront()
                 AddCaseButtonForm.MSGLabel.Visible = False
                 AddCaseButtonForm.Label1.Enabled = True

@@ -56,6 +56,24 @@ Friend Module DesignFlow
                End Sub)
     End Sub
 
+    ''' <summary>Runs the test with nudata.csv (beside the program) holding these lines, then puts
+    ''' the file back.</summary>
+    Public Sub WithNudata(lines As String(), test As Action)
+        Dim path = Ui.Run(Function() Application.StartupPath & "/nudata.csv")
+        Dim kept = File.ReadAllText(path)
+        Try
+            File.WriteAllLines(path, lines)
+            test()
+        Finally
+            File.WriteAllText(path, kept)
+        End Try
+    End Sub
+
+    ''' <summary>Enters a row of a grid as a click on it does.</summary>
+    Public Sub EnterRow(grid As DataGridView, name As String)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = name).Cells(0)
+    End Sub
+
     ''' <summary>A click on a control without PerformClick (picture boxes).</summary>
     Public Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
@@ -69,7 +87,7 @@ Public Class DesignTests
         Return {New Control() {d.QLabel, d.QUnitLabel}, New Control() {d.LMTDLabel, d.LMTUntiLabel},
                 New Control() {d.HeatTransferAreaLabel, d.HeatTransferAreaUnitLabel}, New Control() {d.UdInitialLabel, d.UdInitialUnitLabel},
                 New Control() {d.T_NuTextBox, d.HeatTransferCoeff_hi_UnitLabel}, New Control() {d.BaffleDiameterLabel, d.BaffleDiameterUnitLabel},
-                New Control() {d.S_SideVelocityLabel, d.S_SideVelocityUnitLabel}, New Control() {d.S_CalculateHoLabel, d.S_CalculateHoUnitLabel},
+                New Control() {d.S_SideVelocityLabel, d.S_SideVelocityUnitLabel}, New Control() {d.S_NuTextBox, d.S_CalculateHoUnitLabel},
                 New Control() {d.UoCalcLabel, d.UoCalcUnitLabel}, New Control() {d.T_TotalPRessureDropLabel, d.T_TotalPRessureDropUnitLabel},
                 New Control() {d.ShellThicknessLabel, d.ShellThicknessUnitLabel}}
     End Function
@@ -143,5 +161,127 @@ Public Class DesignTests
         ' Averages (215+75)/2 and (30+68)/2; Pr = Cp visc / k; Ds from 400 tubes, square, 2 passes,
         ' fixed tube plate; Water/Water typical U.
         Assert.Equal({"145.000", "49.000", "7.485", "48.955", "599.8", "1150"}, seen)
+    End Sub
+
+    Private Shared Function Nu(c As Double, n As Double, m As Double, re As Double, pr As Double) As String
+        Return FormatNumber(c * re ^ n * pr ^ m, 3)
+    End Function
+
+    <Fact>
+    Public Sub UserCorrelationFromTheMenuIsListedAndComputedOnSteps7And10()
+        DesignFlow.OpenDesign(DesignFlow.Example1)
+        DesignFlow.Calculate(7)
+        DesignFlow.WithNudata({},
+            Sub()
+                Dim seen = Ui.Run(Function()
+                                      CType(Ui.MainForm, SoftwareMainForm).NusseltNumberCorrelationsToolStripMenuItem.PerformClick()
+                                      Dim a = Ui.Forms.AddCorrelationForm
+                                      a.NameTextBox.Text = "Test Nu"
+                                      a.CTextBox.Text = "0.5"
+                                      a.nTextBox.Text = "0.6"
+                                      a.mTextBox.Text = "0.33"
+                                      a.Format2RadioButton.Checked = True
+                                      a.kTextBox.Text = "0.14"
+                                      a.AddButton.PerformClick()
+                                      Dim d = Ui.Forms.Design1Steps
+                                      DesignFlow.ShowTab(d.refreshTubeUserNuPictureBox)
+                                      DesignFlow.Click(d.refreshTubeUserNuPictureBox)
+                                      d.TCorr2DataGridView.CurrentCell = Nothing
+                                      DesignFlow.EnterRow(d.TCorr2DataGridView, "Test Nu")
+                                      ' Shell side: the wall viscosity is taken (its own box), the tube side's is ignored.
+                                      DesignFlow.ShowTab(d.S_IgnoreViscWCheckBox)
+                                      d.S_IgnoreViscWCheckBox.Checked = False
+                                      d.S_ViscWTextBox.Text = "0.0008"
+                                      DesignFlow.ShowTab(d.refreshShellUserNuPictureBox)
+                                      DesignFlow.Click(d.refreshShellUserNuPictureBox)
+                                      d.SCorr2DataGridView.CurrentCell = Nothing
+                                      DesignFlow.EnterRow(d.SCorr2DataGridView, "Test Nu")
+                                      Return {d.T_CorrelationDescLabel.Text, d.T_NuTextBox.Text, d.S_NuTextBox.Text}
+                                  End Function)
+                Assert.Equal({"Test Nu" & vbCrLf & "Nu = 0.5 * [Re^0.6] * [Pr^0.33] * [u/uw]^0.14",
+                              Nu(0.5, 0.6, 0.33, 3540, 48.955),
+                              FormatNumber(0.5 * 19000 ^ 0.6 * 7.485 ^ 0.33 * 0.5 ^ 0.14, 3)}, seen)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CorrelationRowsShowTheRowEntered()
+        DesignFlow.OpenDesign(DesignFlow.Example1)
+        DesignFlow.Calculate(4)
+        DesignFlow.WithNudata({"Row A,1,0.8,0.4,0,x", "Row B,2,0.8,0.4,0,x"},
+            Sub()
+                Dim seen = Ui.Run(Function()
+                                      Dim d = Ui.Forms.Design1Steps
+                                      DesignFlow.ShowTab(d.refreshTubeUserNuPictureBox)
+                                      DesignFlow.Click(d.refreshTubeUserNuPictureBox)
+                                      DesignFlow.EnterRow(d.TCorr2DataGridView, "Row B")
+                                      DesignFlow.EnterRow(d.TCorr2DataGridView, "Row A")
+                                      Dim a = Ui.Forms.AddCorrelationForm
+                                      a.Show()
+                                      DesignFlow.EnterRow(a.DataGridView1, "Row B")
+                                      DesignFlow.EnterRow(a.DataGridView1, "Row A")
+                                      Return {d.T_CorrelationDescLabel.Text, d.T_NuTextBox.Text, a.CorrelationLabel.Text}
+                                  End Function)
+                Assert.Equal({"Row A" & vbCrLf & "Nu = 1 * [Re^0.8] * [Pr^0.4]", Nu(1, 0.8, 0.4, 3540, 48.955),
+                              "Row A" & vbCrLf & "Nu = 1 * [Re^0.8] * [Pr^0.4]"}, seen)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CorrelationIsFoundByItsWholeName()
+        DesignFlow.OpenDesign(DesignFlow.Example1)
+        DesignFlow.Calculate(7)
+        DesignFlow.WithNudata({"Kern,0.36,0.55,0.33,0,x", "Kern 2,0.2,0.6,0.4,0,x"},
+            Sub()
+                Dim seen = Ui.Run(Function()
+                                      Dim d = Ui.Forms.Design1Steps
+                                      DesignFlow.ShowTab(d.refreshShellUserNuPictureBox)
+                                      DesignFlow.Click(d.refreshShellUserNuPictureBox)
+                                      d.SCorr2DataGridView.CurrentCell = Nothing
+                                      DesignFlow.EnterRow(d.SCorr2DataGridView, "Kern")
+                                      Return d.S_NuTextBox.Text
+                                  End Function)
+                Assert.Equal(Nu(0.36, 0.55, 0.33, 19000, 7.485), seen)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MultipleCasesAddClearDeleteCopyAndRefresh()
+        DesignFlow.OpenDesign(DesignFlow.Example3, cases:=True)
+        Dim locked = Ui.Run(Function() Ui.Forms.AddCaseButtonForm.Visible AndAlso Ui.Forms.AddCaseButtonForm.AddCaseButton.Enabled)
+        DesignFlow.Calculate(11)
+        Ui.Run(Sub()
+                   Dim d = Ui.Forms.Design1Steps
+                   d.T_PhaseCombo.Text = "Gas"
+                   Dim a = Ui.Forms.AddCaseButtonForm
+                   Assert.True(a.Visible AndAlso a.AddCaseButton.Enabled AndAlso a.CaseNameTextBox.Enabled)
+                   a.CaseNameTextBox.Text = "First"
+                   a.AddCaseButton.PerformClick()
+                   a.CaseNameTextBox.Text = "Second"
+                   a.AddCaseButton.PerformClick()
+               End Sub)
+        Dim grid = Ui.Run(Function()
+                              Dim g = Ui.Forms.CasesForm.DataGridView1
+                              Return {g.Columns(1).HeaderText, g.Columns(2).HeaderText, CStr(g.Rows(17).Cells(1).Value),
+                                      CStr(g.Rows(108).Cells(1).Value), CStr(g.Rows(78).Cells(2).Value)}
+                          End Function)
+        Assert.Equal({"Case 1 - First", "Case 2 - Second", "Gas", "Carbon Steel", Ui.Run(Function() Ui.Forms.Design1Steps.UoCalcLabel.Text) & " W/m2'K"}, grid)
+        Ui.TakeMessages()
+        Dim after = Ui.Run(Function()
+                               Dim c = Ui.Forms.CasesForm
+                               Ui.Forms.Design1Steps.T_FluidNameText.Text = "Changed"
+                               Ui.Forms.AddCaseButtonForm.CaseNameTextBox.Text = "First"
+                               c.RefreshButton.PerformClick()
+                               Dim refreshed = CStr(c.DataGridView1.Rows(16).Cells(1).Value)
+                               c.CopyButton.PerformClick()
+                               Dim copied = Clipboard.GetText().Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)(0)
+                               c.ComboBox2.SelectedItem = "Case1"
+                               Dim left = String.Join(",", c.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(x) x.HeaderText))
+                               c.ClearButton.PerformClick()
+                               Return {refreshed, copied, left, c.DataGridView1.ColumnCount.ToString(), c.DataGridView1.RowCount.ToString()}
+                           End Function)
+        Assert.Equal({"Changed", "Description" & vbTab & "Case 1 - First" & vbTab & "Case 2 - Second", "Description,Case 2 - Second", "1", "124"}, after)
+        Assert.Contains("Copied to Clipboard! you can paste the data in any document.", Ui.TakeMessages())
+        Assert.False(locked)
     End Sub
 End Class
