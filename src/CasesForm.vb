@@ -1,4 +1,12 @@
 Public Class CasesForm
+
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Me.Close()
     End Sub
@@ -76,24 +84,22 @@ Public Class CasesForm
     Private Sub CopyDataGridViewToClipboard(ByRef dgv As DataGridView)
         On Error Resume Next
         Dim str As String = ""
-        Dim cl As DataGridViewColumn
-        cl = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-        Do
+        ' Mono's GetFirstColumn and GetNextColumn always return Nothing, so the visible columns
+        ' are listed here in display order.
+        Dim cols = dgv.Columns.Cast(Of DataGridViewColumn)().Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).ToList()
+        For Each cl In cols
             str = str & cl.HeaderText & vbTab
-            cl = dgv.Columns.GetNextColumn(cl, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-        Loop While cl IsNot Nothing
+        Next
         ' Drops the tab left after the last field.
         str = str.Substring(0, str.Length - 1)
         str = str & System.Environment.NewLine
         For Each dr As DataGridViewRow In dgv.Rows
-            cl = dgv.Columns.GetFirstColumn(DataGridViewElementStates.Visible)
-            Do
+            For Each cl In cols
                 If Not dr.Cells(cl.Index).Value Is Nothing Then
                     str = str & dr.Cells(cl.Index).Value.ToString
                 End If
                 str = str & vbTab
-                cl = dgv.Columns.GetNextColumn(cl, DataGridViewElementStates.Visible, DataGridViewElementStates.None)
-            Loop While cl IsNot Nothing
+            Next
             str = str.Substring(0, str.Length - 1)
             str = str & System.Environment.NewLine
         Next

@@ -2,6 +2,13 @@ Imports System.IO
 Partial Public Class Design1Steps
     Inherits System.Windows.Forms.Form
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub Form1_hexdesign__Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Any failing statement is skipped silently, so a missing grid column or an unreadable
         ' file leaves the form partly set up with no message.

@@ -1,5 +1,12 @@
 Public Class NewProjectForm
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub Form13_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         On Error Resume Next
         DateTextbox.Text = Date.Today
@@ -36,9 +43,6 @@ Public Class NewProjectForm
         ' MyFileTypeIsDesign records which one was chosen.
         If RatingMode = False Then
             MyFileTypeIsDesign = True
-            ' The parent is set before the form is shown: set only in its Load, the window shown
-            ' first is left behind, and once the form is closed its paint ends the program.
-            Design1Steps.MdiParent = SoftwareMainForm
             Design1Steps.Visible = True
             Design1Steps.BringToFront()
             StartupForm.SendToBack()

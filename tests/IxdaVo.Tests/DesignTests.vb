@@ -74,6 +74,20 @@ Friend Module DesignFlow
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = name).Cells(0)
     End Sub
 
+    ''' <summary>Answers a message box by pressing its button and keeps its text: under Mono a
+    ''' result set from outside comes back as Cancel from Yes/No and OK/Cancel boxes.</summary>
+    Public Function PressMessageButton(f As Form) As Boolean
+        If Not f.GetType().Name.Contains("MessageBox") Then Return False
+        Dim buttons = Ui.AllControls(f).OfType(Of Button)().ToList()
+        Dim b = If(buttons.FirstOrDefault(Function(x) String.Equals(x.Text.Replace("&", ""), Ui.MessageAnswer.ToString(), StringComparison.OrdinalIgnoreCase)),
+                   buttons.FirstOrDefault(Function(x) x.Text.Replace("&", "") = "OK"))
+        If b Is Nothing Then Return False
+        Dim text = f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).First(Function(fi) fi.FieldType Is GetType(String) AndAlso fi.Name.ToLower().Contains("text"))
+        Ui.Messages.Add(CStr(text.GetValue(f)))
+        b.PerformClick()
+        Return True
+    End Function
+
     ''' <summary>A click on a control without PerformClick (picture boxes).</summary>
     Public Sub Click(c As Control)
         GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
@@ -81,6 +95,15 @@ Friend Module DesignFlow
 End Module
 
 Public Class DesignTests
+    Implements IDisposable
+
+    Public Sub New()
+        Ui.Run(Sub() Ui.DialogHandlers.Add(AddressOf DesignFlow.PressMessageButton))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(Sub() Ui.DialogHandlers.Remove(AddressOf DesignFlow.PressMessageButton))
+    End Sub
 
     ' Per step: the result shown and its unit label.
     Private Shared Function StepResults(d As Design1Steps) As Control()()
@@ -119,10 +142,12 @@ Public Class DesignTests
         DesignFlow.OpenDesign(DesignFlow.Example1)
         Dim hi = Ui.Run(Function()
                             Dim d = Ui.Forms.Design1Steps
+                            DesignFlow.Press(d, d.Calc3Command)
                             DesignFlow.Press(d, d.Calc5Command)
                             Return d.HeatTransferCoeff_hi_Label.Text
                         End Function)
-        Assert.Equal({"Please click on 'Calculate' button on Step 6 before moving on to Step 7"}, Ui.TakeMessages())
+        Assert.Equal({"Please click on 'Calculate' button on Step 4 before moving on to Step 5",
+                      "Please click on 'Calculate' button on Step 6 before moving on to Step 7"}, Ui.TakeMessages())
         Assert.Equal("-", hi)
     End Sub
 
