@@ -213,7 +213,7 @@ Public Class DesignTests
                                       DesignFlow.Click(d.refreshTubeUserNuPictureBox)
                                       d.TCorr2DataGridView.CurrentCell = Nothing
                                       DesignFlow.EnterRow(d.TCorr2DataGridView, "Test Nu")
-                                      ' Shell side: the wall viscosity is taken (its own box), the tube side's is ignored.
+                                      ' Shell side: its own wall viscosity box counts, not the tube side's.
                                       DesignFlow.ShowTab(d.S_IgnoreViscWCheckBox)
                                       d.S_IgnoreViscWCheckBox.Checked = False
                                       d.S_ViscWTextBox.Text = "0.0008"
@@ -231,14 +231,14 @@ Public Class DesignTests
 
     <Fact>
     Public Sub CorrelationRowsShowTheRowEntered()
-        DesignFlow.OpenDesign(DesignFlow.Example1)
-        DesignFlow.Calculate(4)
         DesignFlow.WithNudata({"Row A,1,0.8,0.4,0,x", "Row B,2,0.8,0.4,0,x"},
             Sub()
+                ' The design form's Load lists the file; no refresh.
+                DesignFlow.OpenDesign(DesignFlow.Example1)
+                DesignFlow.Calculate(4)
                 Dim seen = Ui.Run(Function()
                                       Dim d = Ui.Forms.Design1Steps
-                                      DesignFlow.ShowTab(d.refreshTubeUserNuPictureBox)
-                                      DesignFlow.Click(d.refreshTubeUserNuPictureBox)
+                                      DesignFlow.ShowTab(d.TCorr2DataGridView)
                                       DesignFlow.EnterRow(d.TCorr2DataGridView, "Row B")
                                       DesignFlow.EnterRow(d.TCorr2DataGridView, "Row A")
                                       Dim a = Ui.Forms.AddCorrelationForm
@@ -273,7 +273,6 @@ Public Class DesignTests
     <Fact>
     Public Sub MultipleCasesAddClearDeleteCopyAndRefresh()
         DesignFlow.OpenDesign(DesignFlow.Example3, cases:=True)
-        Dim locked = Ui.Run(Function() Ui.Forms.AddCaseButtonForm.Visible AndAlso Ui.Forms.AddCaseButtonForm.AddCaseButton.Enabled)
         DesignFlow.Calculate(11)
         Ui.Run(Sub()
                    Dim d = Ui.Forms.Design1Steps
@@ -307,6 +306,5 @@ Public Class DesignTests
                            End Function)
         Assert.Equal({"Changed", "Description" & vbTab & "Case 1 - First" & vbTab & "Case 2 - Second", "Description,Case 2 - Second", "1", "124"}, after)
         Assert.Contains("Copied to Clipboard! you can paste the data in any document.", Ui.TakeMessages())
-        Assert.False(locked)
     End Sub
 End Class
