@@ -22,8 +22,7 @@ Public Class dblocation
         With OpenFileDialog1
             .Filter = "GarreTor Physical Properties (*.exe)|*.exe|"
             .InitialDirectory = Application.StartupPath
-            .ShowDialog()
-            Me.locationtext.Text = .InitialDirectory & "\Property database Demo.exe"
+            If .ShowDialog() = DialogResult.OK Then Me.locationtext.Text = .FileName
         End With
 
     End Sub

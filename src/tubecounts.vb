@@ -3,8 +3,7 @@ Public Class tubecounts
         On Error Resume Next
         Me.MdiParent = My.Forms.SoftwareMainForm
         On Error Resume Next
-        ' Load reads USUnit and SIUnit, while the radio handlers set USUnits_Count and
-        ' SIUnits_Count. With neither set, US is the default.
+        ' With neither USUnit nor SIUnit set, US is the default.
         If USUnit = False And SIUnit = False Then
             SIRadioButton.Checked = False
             ' Checking US raises USRadioButton_CheckedChanged, which resets every input and fills
@@ -14,6 +13,10 @@ Public Class tubecounts
             USUnit = True
             SIUnit = False
         End If
+        ' Checking the matching unit button runs its handler, which sets USUnits_Count or
+        ' SIUnits_Count for the lists and tables; the shell list is then rebuilt below.
+        SIRadioButton.Checked = SIUnit
+        USRadioButton.Checked = USUnit
         ShellIDComboBox.Items.Clear()
         If USUnit = True Then
             ShellIDComboBox.Items.Add(8)

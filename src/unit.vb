@@ -124,6 +124,7 @@ Public Class unit
         OHeatTransCoeefUnitText.Text = OverallHeatTransferCoeeficientUnit
         ' Keeps the startup form's option in step, but only while that form is shown.
         If StartupForm.Visible And SIUnit Then
+            StartupForm.USOption.Checked = False
             StartupForm.SIOption.Checked = True
         End If
 
@@ -168,6 +169,7 @@ Public Class unit
         FoulingFactorUnitText.Text = FoulingFactorUnit
         OHeatTransCoeefUnitText.Text = OverallHeatTransferCoeeficientUnit
         If StartupForm.Visible And USUnit Then
+            StartupForm.SIOption.Checked = False
             StartupForm.USOption.Checked = True
         End If
 

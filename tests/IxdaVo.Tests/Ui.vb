@@ -87,10 +87,17 @@ Friend Module Ui
 
     ''' <summary>The answer wanted if the box offers it, else its first button's answer.</summary>
     Private Function ButtonFor(f As Form) As DialogResult
-        Dim results = AllControls(f).OfType(Of Button)().Select(Function(b) b.DialogResult).Where(Function(r) r <> DialogResult.None).ToList()
+        Dim results = AllControls(f).OfType(Of Button)().Select(AddressOf ResultOf).Where(Function(r) r <> DialogResult.None).ToList()
         If results.Contains(MessageAnswer) Then Return MessageAnswer
         If MessageAnswer = DialogResult.Yes AndAlso results.Contains(DialogResult.OK) Then Return DialogResult.OK
         Return If(results.Count > 0, results(0), DialogResult.OK)
+    End Function
+
+    ''' <summary>A button's answer: its DialogResult, or the answer its text names (Mono's message box buttons set none).</summary>
+    Private Function ResultOf(b As Button) As DialogResult
+        Dim r As DialogResult
+        If b.DialogResult = DialogResult.None AndAlso [Enum].TryParse(b.Text.Replace("&", ""), r) Then Return r
+        Return b.DialogResult
     End Function
 
     Private Function MessageText(f As Form) As String
