@@ -40,8 +40,9 @@ Public Class DatabaseToolsTests
         End Get
     End Property
 
-    ''' <summary>File > New from the toolbar: a fresh start form, which sets SI units.</summary>
+    ''' <summary>Windows > Close All, then New from the toolbar: a fresh start form, which sets SI units.</summary>
     Private Shared Sub NewStart()
+        Main.CloseAllToolStripMenuItem.PerformClick()
         Main.NewToolStripButton.PerformClick()
     End Sub
 
@@ -108,6 +109,7 @@ Public Class DatabaseToolsTests
     <Fact>
     Public Sub PipeSizesListInchesAndMillimetresRowByRow()
         Ui.Run(Sub()
+                   NewStart()
                    Main.StdPipeSizes.PerformClick()
                    With Ui.Forms.pipesize
                        .Option1.PerformClick()
@@ -127,6 +129,7 @@ Public Class DatabaseToolsTests
     <Fact>
     Public Sub HeatTransferTablesShowSIAndUSValues()
         Ui.Run(Sub()
+                   NewStart()
                    Main.unitsbutton.PerformClick()
                    Ui.Forms.unit.USRadiobutton.PerformClick()
                    Main.HeatTransferCoefficientToolStripMenuItem.PerformClick()
@@ -155,6 +158,7 @@ Public Class DatabaseToolsTests
         Dim file = Path.Combine(folder, "Rec1" & ext)
         Ui.TakeMessages()
         Ui.Run(Sub()
+                   NewStart()
                    GetType(IxdaVo.SoftwareMainForm).GetProperty(button, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Main).PerformClick()
                    Dim f = Application.OpenForms(form)
                    Dim c = Function(name As String) As Object
@@ -205,6 +209,7 @@ Public Class DatabaseToolsTests
     Public Sub SettingsRestoreDefaultsAndSaveIsTheDemoNotice()
         Ui.TakeMessages()
         Ui.Run(Sub()
+                   NewStart()
                    Main.Button1.PerformClick()
                    With Ui.Forms.SettingsForm
                        .SettingDesignPressureTextbox.Text = "99"
@@ -222,20 +227,18 @@ Public Class DatabaseToolsTests
     <Fact>
     Public Sub DatabaseLocationStartsTheSavedProgramOrAsksForIt()
         Dim txt = Path.Combine(Ui.Run(Function() Application.StartupPath), "dblocation.txt")
-        Ui.Run(Sub() Main.PhyProDatabaseLocationSettingsToolStripMenuItem.PerformClick())
-        Ui.Pump()
-        RunWithFile("/bin/true", Sub()
-                                     Ui.Forms.dblocation.Browse.PerformClick()
-                                     Assert.Equal("/bin/true", Ui.Forms.dblocation.locationtext.Text)
-                                     Ui.Forms.dblocation.Save.PerformClick()
-                                 End Sub)
-        Ui.Pump()
-        Ui.Run(Sub() Ui.Forms.dblocation.closedb.PerformClick())
+        Dim messages = RunWithFile("/bin/true", Sub()
+                                                    NewStart()
+                                                    Main.PhyProDatabaseLocationSettingsToolStripMenuItem.PerformClick()
+                                                    Ui.Forms.dblocation.Browse.PerformClick()
+                                                    Assert.Equal("/bin/true", Ui.Forms.dblocation.locationtext.Text)
+                                                    Ui.Forms.dblocation.Save.PerformClick()
+                                                    Ui.Forms.dblocation.closedb.PerformClick()
+                                                    Main.PhysicalPropertyEstimationToolStripMenuItem.PerformClick()
+                                                    Assert.False(Ui.Forms.dblocation.Visible)
+                                                End Sub)
+        Assert.Equal({"Saved!"}, messages)
         Assert.Equal("/bin/true", File.ReadAllLines(txt)(0))
-        Ui.TakeMessages()
-        Ui.Run(Sub() Main.PhysicalPropertyEstimationToolStripMenuItem.PerformClick())
-        Assert.Empty(Ui.TakeMessages())
-        Assert.False(Ui.Run(Function() Ui.Forms.dblocation.Visible))
         File.Delete(txt)
         Ui.Run(Sub() Main.PhysProps.PerformClick())
         Assert.StartsWith("An error has occurred: ", Ui.TakeMessages().Single())
@@ -252,6 +255,7 @@ Public Class DatabaseToolsTests
             "<Property><Component>Ethanol</Component><Molecular_Weight>46.07</Molecular_Weight><Liquid_Density>789</Liquid_Density><Heat_Capacity>2.44</Heat_Capacity></Property>" &
             "</Properties></Export>")
         Dim messages = RunWithFile(xml, Sub()
+                                            NewStart()
                                             Main.ImportFromToolStripMenuItem.PerformClick()
                                             With Ui.Forms.xml_import
                                                 .Button1.PerformClick()
@@ -273,6 +277,7 @@ Public Class DatabaseToolsTests
     <Fact>
     Public Sub AboutWindowsMenuAndViewToggles()
         Ui.Run(Sub()
+                   NewStart()
                    Main.Command5.PerformClick()
                    Assert.Same(Main, Ui.Forms.FrmAbout.MdiParent)
                    Main.StdPipeSizes.PerformClick()
