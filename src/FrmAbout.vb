@@ -2,6 +2,14 @@
 ''' Each handler here turns on On Error Resume Next, so a failure inside it never leaves the form.
 ''' </summary>
 Public Class FrmAbout
+
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub FrmAbout_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         On Error Resume Next
         ' Setting MdiParent throws if that form is not an MDI container; the error is then skipped

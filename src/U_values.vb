@@ -4,6 +4,13 @@
 ''' </summary>
 Public Class U_values
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     ''' <summary>
     ''' Builds the table when the form opens.
     ''' </summary>

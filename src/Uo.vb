@@ -2,6 +2,14 @@ Option Explicit On
 Imports System.IO
 
 Public Class Uo
+
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub Uo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' If the folder is missing, the listing step fails and is skipped, but the unit selection
         ' below still runs.

@@ -2,6 +2,13 @@ Imports System.IO
 
 Public Class User_Fluids
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub User_Fluids_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If the folder is missing, the errors are skipped and the list stays empty, but the unit
         ' selection below still runs.

@@ -1,5 +1,13 @@
 Imports System.IO
 Public Class dblocation
+
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub dblocation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If dblocation.txt is missing, OpenText fails and file stays Nothing. The loop guard then
         ' skips reading, the failing Close is resumed, and the box stays empty.

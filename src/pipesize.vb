@@ -6,6 +6,13 @@ Imports System.Windows.Forms
 ''' </summary>
 Public Class pipesize
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     ''' <summary>
     ''' CheckedChanged also fires on the button that is being unchecked, so only the newly checked
     ''' one refills the lists.

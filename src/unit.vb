@@ -1,6 +1,13 @@
 Imports System.IO
 Public Class unit
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     ''' <summary>
     ''' Reads the saved unit system from Settings.dat next to the executable, then fills every unit
     ''' box for it. Any exception is shown in a message box and the rest of the load is skipped.
