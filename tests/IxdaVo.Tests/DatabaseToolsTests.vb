@@ -270,6 +270,7 @@ Public Class DatabaseToolsTests
                                                 .Button2.PerformClick()
                                             End With
                                         End Sub)
+        File.Delete(xml)
         Assert.Equal({"This feature is not available in this Demo version"}, messages)
     End Sub
 
