@@ -1,5 +1,13 @@
 Imports System.IO
 Public Class dblocation
+
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub dblocation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' If dblocation.txt is missing, OpenText fails and file stays Nothing. The loop guard then
         ' skips reading, the failing Close is resumed, and the box stays empty.
@@ -22,8 +30,7 @@ Public Class dblocation
         With OpenFileDialog1
             .Filter = "GarreTor Physical Properties (*.exe)|*.exe|"
             .InitialDirectory = Application.StartupPath
-            .ShowDialog()
-            Me.locationtext.Text = .InitialDirectory & "\Property database Demo.exe"
+            If .ShowDialog() = DialogResult.OK Then Me.locationtext.Text = .FileName
         End With
 
     End Sub

@@ -1,6 +1,13 @@
 Imports System.IO
 Public Class unit
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     ''' <summary>
     ''' Reads the saved unit system from Settings.dat next to the executable, then fills every unit
     ''' box for it. Any exception is shown in a message box and the rest of the load is skipped.
@@ -124,6 +131,7 @@ Public Class unit
         OHeatTransCoeefUnitText.Text = OverallHeatTransferCoeeficientUnit
         ' Keeps the startup form's option in step, but only while that form is shown.
         If StartupForm.Visible And SIUnit Then
+            StartupForm.USOption.Checked = False
             StartupForm.SIOption.Checked = True
         End If
 
@@ -168,6 +176,7 @@ Public Class unit
         FoulingFactorUnitText.Text = FoulingFactorUnit
         OHeatTransCoeefUnitText.Text = OverallHeatTransferCoeeficientUnit
         If StartupForm.Visible And USUnit Then
+            StartupForm.SIOption.Checked = False
             StartupForm.USOption.Checked = True
         End If
 
