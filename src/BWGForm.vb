@@ -5,10 +5,14 @@
 ''' </summary>
 Public Class BWGForm
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub BWGForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = SoftwareMainForm
-        ' Load can run again when the MDI parent is set, so the rows are cleared before they are added.
-        DataGridView1.Rows.Clear()
 
         ' Wall thickness in inches for BWG 7 to 27, in that order.
         Dim Thickness() As Double = {0.18, 0.165, 0.148, 0.134, 0.12, 0.109, 0.095, 0.083, 0.072, 0.065, 0.058, 0.049, 0.042, 0.035, 0.032, 0.028, 0.025, 0.022, 0.02, 0.018, 0.016}

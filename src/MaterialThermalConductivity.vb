@@ -5,10 +5,14 @@
 ''' </summary>
 Public Class MaterialThermalConductivity
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub MaterialThermalConductivity_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = SoftwareMainForm
-        ' Load can run again when the MDI parent is set, so the rows are cleared before they are added.
-        DataGridView1.Rows.Clear()
 
         Dim Material() As String = {"Carbon steel", "Chrome-moly steel (1.25Cr - 0.5Mo)", "Stainless steel (304 / 316)", "Admiralty brass", "Aluminium brass", "Copper", "Copper-nickel 90/10", "Copper-nickel 70/30", "Nickel 200", "Monel 400", "Inconel 600", "Hastelloy C-276", "Titanium", "Aluminium"}
         Dim K() As Double = {45, 42, 16, 111, 100, 385, 45, 29, 70, 22, 15, 10, 16, 205}

@@ -4,10 +4,14 @@
 ''' </summary>
 Public Class MaxVelocitiesForm
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub MaxVelocitiesForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = SoftwareMainForm
-        ' Load can run again when the MDI parent is set, so the rows are cleared before they are added.
-        DataGridView1.Rows.Clear()
 
         DataGridView1.Rows.Add("Liquids, tube side - maximum", "3", "10")
         DataGridView1.Rows.Add("Liquids, tube side - typical", "1 - 2", "3.3 - 6.6")

@@ -1,5 +1,12 @@
 Public Class StartupForm
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub StartupForm_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Errors in this handler are skipped and the next line runs, so a failure here leaves the
         ' start form usable.

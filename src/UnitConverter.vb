@@ -6,6 +6,13 @@
 ''' </summary>
 Public Class UnitConverter
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private UnitNames As New Dictionary(Of String, String())
     Private UnitSizes As New Dictionary(Of String, Double())
     Private UnitOffsets As New Dictionary(Of String, Double())
@@ -19,10 +26,6 @@ Public Class UnitConverter
     End Sub
 
     Private Sub UnitConverter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Me.MdiParent = SoftwareMainForm
-        ' Load can run again when the MDI parent is set; the lists are filled once.
-        If UnitNames.Count > 0 Then Exit Sub
-
         ' Sizes in SI units; ton is the metric tonne, ton/yd3 uses the short ton of 2000 lb.
         Const lb = 0.45359237, ft = 0.3048, inch = 0.0254, yd = 0.9144, mile = 1609.344
         Const galUS = 0.003785411784, galUK = 0.00454609, oz = 0.028349523125

@@ -1,5 +1,12 @@
 Public Class exportdatasheet
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub CloseBtn_Click(sender As Object, e As EventArgs) Handles CloseBtn.Click
         ' Hides rather than closes, so the typed comments and molecular weights stay on this
         ' instance.

@@ -6,6 +6,13 @@ Imports Microsoft.Office.Interop
 ''' It shows the units of the chosen system and labels the fluids by design or rating mode.
 ''' </summary>
 Public Class importxls
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub importxls_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MdiParent = SoftwareMainForm
 

@@ -3,37 +3,6 @@ Imports System.Reflection
 ''' <summary>Databases and tools opened from the main window's buttons and menus.</summary>
 Public Class DatabaseToolsTests
 
-    Private Shared _guarded As Boolean
-
-    ''' <summary>
-    ''' Two Mono faults, guarded once: an exception left unhandled in a UI event makes Mono call
-    ''' Application.Exit, which the main form's closing event calls again until the stack overflows,
-    ''' so such exceptions are kept in Ui.Messages; and a form whose MdiParent is set in its Load
-    ''' leaves a window that, once the form is closed, keeps getting messages for the disposed form
-    ''' (starving the message box timer), so that window is destroyed.
-    ''' </summary>
-    Public Sub New()
-        Ui.Run(Sub()
-                   If _guarded Then Return
-                   _guarded = True
-                   AddHandler Application.ThreadException, Sub(s, e)
-                                                               If TypeOf e.Exception IsNot Threading.ThreadAbortException Then Ui.Messages.Add("Unhandled: " & e.Exception.ToString())
-                                                           End Sub
-                   Application.AddMessageFilter(New DisposedWindowFilter())
-               End Sub)
-    End Sub
-
-    Private Class DisposedWindowFilter
-        Implements IMessageFilter
-
-        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
-            Dim c = Control.FromHandle(m.HWnd)
-            If c Is Nothing OrElse Not c.IsDisposed Then Return False
-            Type.GetType("System.Windows.Forms.XplatUI, System.Windows.Forms").GetMethod("DestroyWindow", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, {m.HWnd})
-            Return True
-        End Function
-    End Class
-
     Private Shared ReadOnly Property Main As IxdaVo.SoftwareMainForm
         Get
             Return Ui.Forms.SoftwareMainForm
@@ -151,10 +120,7 @@ Public Class DatabaseToolsTests
     <InlineData("Command10", "User_Fluids", "IDtxtFields", "NametxtFields", ".fluid")>
     <InlineData("Command12", "Uo", "txtFields1", "OverallHTtxtFields", ".u")>
     Public Sub UserDatabaseRecordsAreAddedFoundReadAndDeleted(button As String, form As String, idBox As String, valueBox As String, ext As String)
-        ' The build makes the UserDB folders beside the exe; under the test host the program's
-        ' folder is the host's, so they are made here.
         Dim folder = Path.Combine(Ui.Run(Function() Application.StartupPath), "UserDB", If(ext = ".u", "U", If(ext = ".tube", "Tubes", "Fluids")))
-        Directory.CreateDirectory(folder)
         Dim file = Path.Combine(folder, "Rec1" & ext)
         Ui.TakeMessages()
         Ui.Run(Sub()

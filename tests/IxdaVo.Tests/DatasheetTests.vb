@@ -32,9 +32,7 @@ Public Class DatasheetTests
     Public Sub RatingExample4DatasheetAndExcelDatasheetShowTheResults()
         Dim p As Dictionary(Of String, String) = Nothing
         Export(Sub()
-                   Ui.Forms.StartupForm.ExamplesComboBox.Text = "Example 4 - Water Exchanger - Rating Mode (SI Units)"
-                   DatasheetSteps.Press(Ui.Forms.StartupForm.Button1)
-                   DatasheetSteps.Press(Ui.Forms.NewProjectForm.StartButton)
+                   DatasheetSteps.OpenExample("Example 4 - Water Exchanger - Rating Mode (SI Units)")
                    Dim r = Ui.Forms.rate
                    For Each b In {r.Calculate2Button, r.Calculate3Button, r.Calculate4Button, r.Button12}
                        DatasheetSteps.Press(b)
@@ -98,11 +96,20 @@ Friend Module DatasheetSteps
         b.PerformClick()
     End Sub
 
+    ''' <summary>Start form (shown again if closed): the example picked afresh, single case, GO, then Start.</summary>
+    Public Sub OpenExample(example As String)
+        Dim s = Ui.Forms.StartupForm
+        If Not s.Visible Then s.Show()
+        s.CasesCheckBox.Checked = False
+        s.ExamplesComboBox.SelectedIndex = -1
+        s.ExamplesComboBox.Text = example
+        Press(s.Button1)
+        Press(Ui.Forms.NewProjectForm.StartButton)
+    End Sub
+
     ''' <summary>Start form: example, GO, Start, then Calculate on steps 1 to 11.</summary>
     Public Function RunExample(example As String) As IxdaVo.Design1Steps
-        Ui.Forms.StartupForm.ExamplesComboBox.Text = example
-        Press(Ui.Forms.StartupForm.Button1)
-        Press(Ui.Forms.NewProjectForm.StartButton)
+        OpenExample(example)
         Dim d = Ui.Forms.Design1Steps
         For Each b In {d.CalcButton3, d.CalculateButton2, d.Calc3Command, d.Calc4Command, d.Calc5Command, d.Calc6Command, d.Calc7Command, d.Calc8Command, d.Calc9Command, d.Calc10Command, d.Calc11Command}
             Press(b)
