@@ -1,5 +1,12 @@
 Public Class exportxls
 
+    Public Sub New()
+        InitializeComponent()
+        ' Parented before it is first shown: under Mono a parent first set in Load leaves a stray
+        ' window that ends the program once this form is closed.
+        MdiParent = SoftwareMainForm
+    End Sub
+
     Private Sub Command3_Click(sender As Object, e As EventArgs) Handles Command3.Click
         On Error Resume Next
         ' Hiding keeps this instance, so format and file name survive reopening.
@@ -25,11 +32,16 @@ Public Class exportxls
             FilenameTextBox.Text = "IxdaVo Exported Results"
         End If
 
-        summaryexp.export(exportflag, FolderBrowserDialog1, FilenameTextBox.Text, SummaryForm.DataGridView1)
+        ' In rating mode the summary is SummaryForm2's grid.
+        If RatingMode = True Then
+            summaryexp.export(exportflag, FolderBrowserDialog1, FilenameTextBox.Text, SummaryForm2.DataGridView1)
+        Else
+            summaryexp.export(exportflag, FolderBrowserDialog1, FilenameTextBox.Text, SummaryForm.DataGridView1)
+        End If
 
     End Sub
 
-    Private Sub exportxls_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub exportxls_Load(sender As Object, e As EventArgs) Handles Me.Load, Me.VisibleChanged
         On Error Resume Next
         Me.MdiParent = SoftwareMainForm
         If RatingMode = True Then
