@@ -60,17 +60,6 @@ Public Class SummarySaveTests
         Return True
     End Function
 
-    ''' <summary>
-    ''' Answers a message box with Ui.MessageAnswer when it offers that button: Mono's Yes and No
-    ''' buttons carry no or another DialogResult, so the harness's own answer misses them.
-    ''' </summary>
-    Private Shared Function Answer(f As Form) As Boolean
-        If Not f.GetType().Name.Contains("MessageBox") Then Return False
-        If Not Ui.AllControls(f).OfType(Of Button)().Any(Function(b) b.Text.Replace("&", "") = Ui.MessageAnswer.ToString()) Then Return False
-        f.DialogResult = Ui.MessageAnswer
-        Return True
-    End Function
-
     Private Shared Function NewFolder() As String
         ' Not under the shared temp folder: the folder browser lists the chosen folder's parents, and
         ' folders that other processes remove while it reads them make it fail.
@@ -162,35 +151,34 @@ Public Class SummarySaveTests
     Public Sub ProjectSavedIsListedByOpenAndDeleted(rating As Boolean, ext As String, line As String)
         Dim dir = Ui.Run(Function() Application.StartupPath & "\Saved_Cases\")
         Dim file = (dir & "summary save test" & ext).Replace("\", "/")
-        Ui.DialogHandlers.Add(AddressOf Answer)
         Ui.Pump()
-        Try
-            Dim main = Ui.Run(Function() CType(Ui.MainForm, IxdaVo.SoftwareMainForm))
-            Dim saved = Ui.Run(Function()
-                                   RunExample(rating)
-                                   If rating Then main.RatingProjectToolStripMenuItem1.PerformClick() Else main.DesignProjectToolStripMenuItem.PerformClick()
-                                   Ui.Forms.SaveForm.FileNameTextBox.Text = "summary save test"
-                                   Ui.Forms.SaveForm.SaveButton.PerformClick()
-                                   Return {IxdaVo.savedfilename, IxdaVo.savedpath, CStr(IxdaVo.savedmethod)}
-                               End Function)
-            Assert.Equal({"summary save test" & ext, dir, "1"}, saved)
-            Dim lines = System.IO.File.ReadAllLines(file)
-            Assert.Equal("SIOption=True", lines(0))
-            Assert.Contains(line, lines)
+        Dim main = Ui.Run(Function() CType(Ui.MainForm, IxdaVo.SoftwareMainForm))
+        Dim saved = Ui.Run(Function()
+                               RunExample(rating)
+                               If rating Then main.RatingProjectToolStripMenuItem1.PerformClick() Else main.DesignProjectToolStripMenuItem.PerformClick()
+                               Ui.Messages.Clear()
+                               Ui.Forms.SaveForm.FileNameTextBox.Text = ""
+                               Ui.Forms.SaveForm.SaveButton.PerformClick()
+                               Assert.Equal({"Please enter a file name under ID"}, Ui.Messages)
+                               Ui.Forms.SaveForm.FileNameTextBox.Text = "summary save test"
+                               Ui.Forms.SaveForm.SaveButton.PerformClick()
+                               Return {IxdaVo.savedfilename, IxdaVo.savedpath, CStr(IxdaVo.savedmethod)}
+                           End Function)
+        Assert.Equal({"summary save test" & ext, dir, "1"}, saved)
+        Dim lines = System.IO.File.ReadAllLines(file)
+        Assert.Equal("SIOption=True", lines(0))
+        Assert.Contains(line, lines)
 
-            Dim listed = Ui.Run(Function()
-                                    If rating Then main.RatingProjectToolStripMenuItem.PerformClick() Else main.DesignRateToolStripMenuItem.PerformClick()
-                                    Dim l = Ui.Forms.LoadForm
-                                    Dim names = l.projectsListBox.Items.Cast(Of String)().ToList()
-                                    l.Loadfile1RadioButton.Checked = True
-                                    l.projectsListBox.SelectedItem = "summary save test" & ext
-                                    l.DeleteProjectButton.PerformClick()
-                                    Return names.Contains("summary save test" & ext) AndAlso Not l.projectsListBox.Items.Contains("summary save test" & ext)
-                                End Function)
-            Assert.True(listed)
-            Assert.False(System.IO.File.Exists(file))
-        Finally
-            Ui.DialogHandlers.Remove(AddressOf Answer)
-        End Try
+        Dim listed = Ui.Run(Function()
+                                If rating Then main.RatingProjectToolStripMenuItem.PerformClick() Else main.DesignRateToolStripMenuItem.PerformClick()
+                                Dim l = Ui.Forms.LoadForm
+                                Dim names = l.projectsListBox.Items.Cast(Of String)().ToList()
+                                l.Loadfile1RadioButton.Checked = True
+                                l.projectsListBox.SelectedItem = "summary save test" & ext
+                                l.DeleteProjectButton.PerformClick()
+                                Return names.Contains("summary save test" & ext) AndAlso Not l.projectsListBox.Items.Contains("summary save test" & ext)
+                            End Function)
+        Assert.True(listed)
+        Assert.False(System.IO.File.Exists(file))
     End Sub
 End Class
