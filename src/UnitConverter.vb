@@ -72,8 +72,9 @@ Public Class UnitConverter
                     {1, Btu / (ft ^ 2 * h), Btu / ft ^ 2, cal / 0.0001, 1000 * cal / (ft ^ 2 * h), 1000 * cal / h, 1000, 1.8 * Btu / (ft ^ 2 * h), 10000})
         AddQuantity("Mass Flux", {MassFluxUnit_kg_m2s, MassFluxUnit_g_cm2s, MassFluxUnit_kg_m2h, MassFluxUnit_lb_ft2h, MassFluxUnit_lb_ft2s, MassFluxUnit_tonne_m2h}, {1, 10, 1 / h, lb / (ft ^ 2 * h), lb / ft ^ 2, 1000 / h})
 
-        FromPrefixComboBox.Items.AddRange(New Object() {"", Unit_Pref_kilo, Unit_Pref_Mega, Unit_Pref_Gega, Unit_Pref_Centi, Unit_Pref_milli, Unit_Pref_micro, Unit_Pref_nano})
-        ToPrefixComboBox.Items.AddRange(New Object() {"", Unit_Pref_kilo, Unit_Pref_Mega, Unit_Pref_Gega, Unit_Pref_Centi, Unit_Pref_milli, Unit_Pref_micro, Unit_Pref_nano})
+        Dim Prefixes As Object() = {"", Unit_Pref_kilo, Unit_Pref_Mega, Unit_Pref_Gega, Unit_Pref_Centi, Unit_Pref_milli, Unit_Pref_micro, Unit_Pref_nano}
+        FromPrefixComboBox.Items.AddRange(Prefixes)
+        ToPrefixComboBox.Items.AddRange(Prefixes)
         FromPrefixComboBox.SelectedIndex = 0
         ToPrefixComboBox.SelectedIndex = 0
         DecimalComboBox.Text = "2"

@@ -88,11 +88,7 @@ End Class
 Friend Module DatasheetSteps
     ''' <summary>Selects the tab pages holding the button, as a user would, then clicks it.</summary>
     Public Sub Press(b As Button)
-        Dim c As Control = b
-        While c IsNot Nothing
-            If TypeOf c Is TabPage Then CType(c.Parent, TabControl).SelectedTab = CType(c, TabPage)
-            c = c.Parent
-        End While
+        DesignFlow.ShowTab(b)
         b.PerformClick()
     End Sub
 
@@ -111,7 +107,7 @@ Friend Module DatasheetSteps
     Public Function RunExample(example As String) As IxdaVo.Design1Steps
         OpenExample(example)
         Dim d = Ui.Forms.Design1Steps
-        For Each b In {d.CalcButton3, d.CalculateButton2, d.Calc3Command, d.Calc4Command, d.Calc5Command, d.Calc6Command, d.Calc7Command, d.Calc8Command, d.Calc9Command, d.Calc10Command, d.Calc11Command}
+        For Each b In DesignFlow.CalcButtons(d)
             Press(b)
         Next
         Return d

@@ -40,18 +40,12 @@ Friend Module DesignFlow
         End While
     End Sub
 
-    ''' <summary>Shows the button's tab and presses it.</summary>
-    Public Sub Press(d As Design1Steps, b As Button)
-        ShowTab(b)
-        b.PerformClick()
-    End Sub
-
     ''' <summary>Presses Calculate on steps 1 to n in order.</summary>
     Public Sub Calculate(n As Integer)
         Ui.Run(Sub()
                    Dim d = Ui.Forms.Design1Steps
                    For Each b In CalcButtons(d).Take(n)
-                       Press(d, b)
+                       DatasheetSteps.Press(b)
                    Next
                End Sub)
     End Sub
@@ -128,7 +122,7 @@ Public Class DesignTests
                               Dim buttons = DesignFlow.CalcButtons(d)
                               For i = 0 To 10
                                   Dim before = rows(i)(0).Text
-                                  DesignFlow.Press(d, buttons(i))
+                                  DatasheetSteps.Press(buttons(i))
                                   l.Add(If(rows(i)(0).Text <> before AndAlso rows(i)(0).Text <> "", "", "step " & (i + 1) & " not filled ") & rows(i)(1).Text)
                               Next
                               Return String.Join("|", l)
@@ -142,8 +136,8 @@ Public Class DesignTests
         DesignFlow.OpenDesign(DesignFlow.Example1)
         Dim hi = Ui.Run(Function()
                             Dim d = Ui.Forms.Design1Steps
-                            DesignFlow.Press(d, d.Calc3Command)
-                            DesignFlow.Press(d, d.Calc5Command)
+                            DatasheetSteps.Press(d.Calc3Command)
+                            DatasheetSteps.Press(d.Calc5Command)
                             Return d.HeatTransferCoeff_hi_Label.Text
                         End Function)
         Assert.Equal({"Please click on 'Calculate' button on Step 4 before moving on to Step 5",
@@ -178,7 +172,7 @@ Public Class DesignTests
                               Dim d = Ui.Forms.Design1Steps
                               DesignFlow.ShowTab(d.EstimateDsCheck)
                               d.EstimateDsCheck.Checked = True
-                              DesignFlow.Press(d, d.Data5LoadButton)
+                              DatasheetSteps.Press(d.Data5LoadButton)
                               d.DataGridView1.CurrentCell = d.DataGridView1.Rows(2).Cells(0)
                               Return {d.S_AverageTempLabel.Text, d.T_AverageTempLabel.Text, d.S_PrText.Text, d.T_PrText.Text,
                                       Math.Round(CDbl(d.DsText.Text), 1).ToString(), d.UassText.Text}

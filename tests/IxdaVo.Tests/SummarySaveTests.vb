@@ -9,48 +9,17 @@ Public Class SummarySaveTests
     Private Const Example4 = "Example 4 - Water Exchanger - Rating Mode (SI Units)"
 
     ''' <summary>
-    ''' Picks the example on the start form, then GO and Start, from a fresh state. Call Ui.Pump
-    ''' first: under Mono a form closed with a paint still queued (after a message box) fails.
-    ''' </summary>
-    Private Shared Sub StartExample(example As String)
-        Dim s = Ui.Forms.StartupForm
-        ' Deselecting first closes what earlier tests left open, so the example loads afresh.
-        s.ExamplesComboBox.SelectedIndex = -1
-        s.ExamplesComboBox.Text = example
-        s.Button1.PerformClick()
-        Ui.Forms.NewProjectForm.StartButton.PerformClick()
-    End Sub
-
-    ''' <summary>Brings the tab pages holding the control to the front, then clicks it.</summary>
-    Private Shared Sub Press(b As Button)
-        Dim p As Control = b
-        While p.Parent IsNot Nothing
-            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = CType(p, TabPage)
-            p = p.Parent
-        End While
-        b.PerformClick()
-    End Sub
-
-    ''' <summary>
     ''' Example 1 through step 11 with Design1Steps' Calculate buttons, or Example 4 through the
     ''' rating form's three; hands back the mode's Summary button.
     ''' </summary>
     Private Shared Function RunExample(rating As Boolean) As Button
-        If rating Then
-            StartExample(Example4)
-            Dim r = Ui.Forms.rate
-            For Each b In {r.Calculate2Button, r.Calculate3Button, r.Calculate4Button}
-                Press(b)
-            Next
-            Return r.SummaryButton
-        End If
-        StartExample(Example1)
-        Dim d = Ui.Forms.Design1Steps
-        For Each b In {d.CalcButton3, d.CalculateButton2, d.Calc3Command, d.Calc4Command, d.Calc5Command, d.Calc6Command,
-                       d.Calc7Command, d.Calc8Command, d.Calc9Command, d.Calc10Command, d.Calc11Command}
-            Press(b)
+        If Not rating Then Return DatasheetSteps.RunExample(Example1).SummaryButton
+        DatasheetSteps.OpenExample(Example4)
+        Dim r = Ui.Forms.rate
+        For Each b In {r.Calculate2Button, r.Calculate3Button, r.Calculate4Button}
+            DatasheetSteps.Press(b)
         Next
-        Return d.SummaryButton
+        Return r.SummaryButton
     End Function
 
     ''' <summary>Presses OK on Mono's folder browser, keeping the SelectedPath set beforehand.</summary>
@@ -112,7 +81,7 @@ Public Class SummarySaveTests
         Ui.Pump()
         Try
             Dim grid = Ui.Run(Function()
-                                  Press(RunExample(rating))
+                                  DatasheetSteps.Press(RunExample(rating))
                                   Dim summary As Form = If(rating, CType(Ui.Forms.SummaryForm2, Form), Ui.Forms.SummaryForm)
                                   Dim g = Cells(Ui.AllControls(summary).OfType(Of DataGridView)().Single())
                                   Ui.AllControls(summary).OfType(Of Button)().Single(Function(b) b.Name = "ExportButton").PerformClick()
