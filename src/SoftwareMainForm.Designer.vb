@@ -57,6 +57,7 @@ Partial Class SoftwareMainForm
         Me.ViewMenu = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolBarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StatusBarToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DrawingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImportToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImportFromToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImportFromMsExcelToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -330,7 +331,7 @@ Partial Class SoftwareMainForm
         '
         'ViewMenu
         '
-        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolBarToolStripMenuItem, Me.StatusBarToolStripMenuItem})
+        Me.ViewMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolBarToolStripMenuItem, Me.StatusBarToolStripMenuItem, Me.DrawingsToolStripMenuItem})
         Me.ViewMenu.Name = "ViewMenu"
         Me.ViewMenu.Size = New System.Drawing.Size(44, 20)
         Me.ViewMenu.Text = "&View"
@@ -352,6 +353,12 @@ Partial Class SoftwareMainForm
         Me.StatusBarToolStripMenuItem.Name = "StatusBarToolStripMenuItem"
         Me.StatusBarToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
         Me.StatusBarToolStripMenuItem.Text = "&Error Log"
+        '
+        'DrawingsToolStripMenuItem
+        '
+        Me.DrawingsToolStripMenuItem.Name = "DrawingsToolStripMenuItem"
+        Me.DrawingsToolStripMenuItem.Size = New System.Drawing.Size(122, 22)
+        Me.DrawingsToolStripMenuItem.Text = "Drawings"
         '
         'ImportToolStripMenuItem
         '
@@ -1013,6 +1020,7 @@ Partial Class SoftwareMainForm
     Friend WithEvents ViewMenu As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StatusBarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DrawingsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents NewProjectButton As System.Windows.Forms.Button
     Friend WithEvents ToolStripStatusLabel3 As System.Windows.Forms.ToolStripStatusLabel

@@ -538,10 +538,11 @@ Public Class SoftwareMainForm
         ' the window opens with whatever unit flags were already set.
         On Error Resume Next
 
-        ' When dDateGood(90) returns False the main window is hidden, yet the startup form below
-        ' is still shown and the settings are still read.
+        ' When dDateGood(90) returns False the main window, and the startup form inside it, is
+        ' hidden once it has been shown (a Hide here would be undone by the Show that raised
+        ' Load); the startup form below is still shown and the settings are still read.
         If dDateGood(90) = False Then
-            Me.Hide()
+            BeginInvoke(New MethodInvoker(AddressOf Hide))
         End If
 
         StartupForm.Visible = True
@@ -782,10 +783,20 @@ Public Class SoftwareMainForm
 
     End Sub
 
+    Private Sub DrawingsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DrawingsToolStripMenuItem.Click
+        On Error Resume Next
+        DrawingsForm.Visible = True
+        DrawingsForm.BringToFront()
+    End Sub
+
     Private Sub SoftwareMainForm_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
         On Error Resume Next
         ' Application.Exit closes every open form and ends the message loop, so closing the main
-        ' window also ends forms that were only hidden.
+        ' window also ends forms that were only hidden. Under Mono, Application.Exit raises this
+        ' event again, so it is called only on the first run.
+        Static exiting As Boolean
+        If exiting Then Exit Sub
+        exiting = True
         Application.Exit()
 
     End Sub

@@ -12,9 +12,10 @@ Public Class StartupForm
         ' start form usable.
         On Error Resume Next
         MdiParent = SoftwareMainForm
-        ' The form is only hidden here, and the rest of this handler still runs.
+        ' The form is hidden once it has been shown (a Hide here would be undone by the Show that
+        ' raised Load), and the rest of this handler still runs.
         If dDateGood(90) = False Then
-            Me.Hide()
+            BeginInvoke(New MethodInvoker(AddressOf Hide))
         End If
         ' The default flags match SIOption, which the designer marks as checked.
         SIUnit = True
@@ -129,15 +130,17 @@ Public Class StartupForm
     End Sub
 
     ''' <summary>
-    ''' CheckedChanged fires for unchecking as well, so these flags follow whichever unit handler
-    ''' ran last.
+    ''' CheckedChanged fires for unchecking as well, so each handler sets the flags only when its
+    ''' own button is checked.
     ''' </summary>
     Private Sub SIOption_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles SIOption.CheckedChanged
+        If Not SIOption.Checked Then Return
         SIUnit = True
         USUnit = False
     End Sub
 
     Private Sub USOption_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles USOption.CheckedChanged
+        If Not USOption.Checked Then Return
         SIUnit = False
         USUnit = True
 

@@ -23,7 +23,7 @@ Partial Module mdem
 
         If CalAction = 2 Then ' temp diff tab
             Design1Steps.IDText.Text = FormatNumber(0.81, 3) ' in
-            Design1Steps.CLLabel.Text = FormatNumber(6.25, 3) ' in
+            Design1Steps.CLLabel.Text = FormatNumber(0.25, 3) ' in
             Design1Steps.CounterCurrentFlowRadiobutton.Checked = True
             Design1Steps.LMTDLabel.Text = FormatNumber(152.196, 3) ' Deg F
             Design1Steps.RLabel.Text = FormatNumber(2.714, 3) '  No unit

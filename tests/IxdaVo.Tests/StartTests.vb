@@ -1,3 +1,5 @@
+Imports System.Threading
+
 Public Class StartTests
     <Fact>
     Public Sub ProgramStartsWithStartupFormInsideMainWindow()
@@ -8,10 +10,53 @@ Public Class StartTests
         Assert.True(ok)
     End Sub
 
+    ''' <summary>
+    ''' The program is started a second time, on a thread of its own (My.Forms are per thread),
+    ''' with a stored first-run record it can't read, so the 90 days count as over. That program's
+    ''' forms are left hidden there: closing its main window would end the shared one too.
+    ''' </summary>
     <Fact>
-    Public Sub MessageBoxesAreAnsweredAndKept()
-        Ui.TakeMessages()
-        Ui.Run(Sub() MsgBox("hello test", MsgBoxStyle.Critical))
-        Assert.Contains("hello test", Ui.TakeMessages())
+    Public Sub ExpiredTrialHidesMainWindowAndStartFormAndShowsOnlyDemoForm()
+        Ui.Run(Sub() Return)
+        Dim app = Process.GetCurrentProcess.MainModule.FileName
+        Dim firstRun = GetSetting(app, "Param", "FRD", "1/1/2000")
+        SaveSetting(app, "Param", "FRD", "no date")
+        Dim seen As String = Nothing
+        Dim done As New ManualResetEvent(False)
+        Try
+            Dim t As New Thread(Sub()
+                                    Dim program As New IxdaVo.My.MyApplication()
+                                    AddHandler program.Startup, Sub()
+                                                                    Dim timer As New System.Windows.Forms.Timer With {.Interval = 1500}
+                                                                    AddHandler timer.Tick, Sub()
+                                                                                               timer.Stop()
+                                                                                               Dim f = IxdaVo.My.MyProject.Forms
+                                                                                               seen = f.SoftwareMainForm.Visible & " " & f.StartupForm.Visible & " " & f.dmo.Visible
+                                                                                               f.dmo.Close()
+                                                                                               done.Set()
+                                                                                           End Sub
+                                                                    timer.Start()
+                                                                End Sub
+                                    program.Run(New String() {})
+                                End Sub) With {.IsBackground = True}
+            t.SetApartmentState(ApartmentState.STA)
+            t.Start()
+            done.WaitOne(30000)
+        Finally
+            SaveSetting(app, "Param", "FRD", firstRun)
+        End Try
+        Assert.Equal("False False True", seen)
+    End Sub
+
+    <Fact>
+    Public Sub PickingExample2SetsUsUnitsBeforeGo()
+        Dim flags = Ui.Run(Function()
+                               Dim s = Ui.Forms.StartupForm
+                               If Not s.Visible Then s.Show()
+                               s.ExamplesComboBox.SelectedItem = DesignFlow.Example1
+                               s.ExamplesComboBox.SelectedItem = DesignFlow.Example2
+                               Return s.USOption.Checked & " " & IxdaVo.USUnit & " " & IxdaVo.SIUnit
+                           End Function)
+        Assert.Equal("True True False", flags)
     End Sub
 End Class

@@ -27,6 +27,15 @@ Public Class ToolFormsTests
     End Sub
 
     <Fact>
+    Public Sub DrawingsOpenFromViewMenuInsideMainWindow()
+        Dim ok = Ui.Run(Function()
+                            Main().DrawingsToolStripMenuItem.PerformClick()
+                            Return Ui.Forms.DrawingsForm.Visible AndAlso Ui.Forms.DrawingsForm.MdiParent Is Ui.MainForm
+                        End Function)
+        Assert.True(ok)
+    End Sub
+
+    <Fact>
     Public Sub ThermalConductivityTableOpensFromKButton()
         Dim rowsSeen = Ui.Run(Function()
                                   Main().KButton.PerformClick()
