@@ -78,9 +78,9 @@ Friend Module Ui
     ''' <summary>
     ''' Two Mono faults the shared program meets: an exception left unhandled in a UI event (the
     ''' test host aborts the UI thread when it ends) calls Application.Exit, which would end the
-    ''' shared program, so such exceptions are kept in Messages; and a form whose MdiParent is set in its Load event leaves a window behind that,
-    ''' once the form is closed, keeps getting paint messages for the disposed form, so that window
-    ''' is destroyed.
+    ''' shared program, so such exceptions are kept in Messages; and a form whose MdiParent is set
+    ''' in its Load event leaves a window behind that, once the form is closed, keeps getting paint
+    ''' messages for the disposed form, so that window is destroyed.
     ''' </summary>
     Private Class DisposedWindowFilter
         Implements IMessageFilter
