@@ -13,7 +13,7 @@ Public Class StartTests
     ''' <summary>
     ''' The program is started a second time, on a thread of its own (My.Forms are per thread),
     ''' with a stored first-run record it can't read, so the 90 days count as over. That program's
-    ''' forms are left hidden there: closing its main window would end the shared one too.
+    ''' main window is then disposed, which ends its thread: closing it would end the shared one too.
     ''' </summary>
     <Fact>
     Public Sub ExpiredTrialHidesMainWindowAndStartFormAndShowsOnlyDemoForm()
@@ -33,6 +33,7 @@ Public Class StartTests
                                                                                                Dim f = IxdaVo.My.MyProject.Forms
                                                                                                seen = f.SoftwareMainForm.Visible & " " & f.StartupForm.Visible & " " & f.dmo.Visible
                                                                                                f.dmo.Close()
+                                                                                               f.SoftwareMainForm.Dispose()
                                                                                                done.Set()
                                                                                            End Sub
                                                                     timer.Start()
@@ -42,6 +43,7 @@ Public Class StartTests
             t.SetApartmentState(ApartmentState.STA)
             t.Start()
             done.WaitOne(30000)
+            t.Join(10000)
         Finally
             SaveSetting(app, "Param", "FRD", firstRun)
         End Try
