@@ -22,7 +22,7 @@ Public Class AddCaseButtonForm
                 Dim realtimeflag As Boolean
                 realtimeflag = False
                 Colindex = 0
-                If CasesForm.DataGridView1.ColumnCount > 1 Then
+                If CasesForm.DataGridView1.ColumnCount >= 1 Then
                     For i As Integer = 0 To CasesForm.DataGridView1.Columns.Count - 1
                         ' Headers follow "Case <index> - <name>", so a name matches only at its
                         ' own column index: column 2 headed "Case 2 - Run A" matches the name "Run
