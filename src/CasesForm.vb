@@ -62,7 +62,9 @@ Public Class CasesForm
         Dim msg = MsgBox("Are you sure you want to delete " + ComboBox2.Text + "?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Delete Case")
         If msg = MsgBoxResult.Yes Then
             DataGridView1.Columns.Remove(ComboBox2.Text)
+            RemoveHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged
             ComboBox2.Items.Remove(ComboBox2.Text)
+            AddHandler ComboBox2.SelectedIndexChanged, AddressOf ComboBox2_SelectedIndexChanged
         End If
     End Sub
 
@@ -82,7 +84,6 @@ Public Class CasesForm
     ''' order, with null cells as empty fields.
     ''' </summary>
     Private Sub CopyDataGridViewToClipboard(ByRef dgv As DataGridView)
-        On Error Resume Next
         Dim str As String = ""
         ' Mono's GetFirstColumn and GetNextColumn always return Nothing, so the visible columns
         ' are listed here in display order.
@@ -120,7 +121,7 @@ Public Class CasesForm
             Dim titlei As String
             titlei = ""
             If DataGridView1.ColumnCount > 1 Then
-                For col As Integer = 0 To DataGridView1.Columns.Count
+                For col As Integer = 0 To DataGridView1.Columns.Count - 1
                     titlei = "Case " & col & " - " & CaseName
                     If titlei = DataGridView1.Columns(col).HeaderText Then
                         If RatingMode = True Then
@@ -133,6 +134,7 @@ Public Class CasesForm
                 Next
             End If
         Catch ex As Exception
+            MsgBox("An Error has occurred: " & ex.Message, MsgBoxStyle.Critical, "Critical Error")
         End Try
     End Sub
 End Class
