@@ -222,7 +222,7 @@ Partial Public Class Design1Steps
         On Error Resume Next
 
         ' ReCalc2Label is shown only while the adjusted clearance is nonzero.
-        If AdjustClearanceText.Text <> 0 Then
+        If IsNumeric(AdjustClearanceText.Text) AndAlso AdjustClearanceText.Text <> 0 Then
             ReCalc2Label.Visible = True
         Else
             ReCalc2Label.Visible = False
@@ -512,7 +512,7 @@ Partial Public Class Design1Steps
         On Error Resume Next
 
         ' Nothing is shown until the other temperature has been entered.
-        If S_T2Text.Text = Nothing Then
+        If Not IsNumeric(S_T1Text.Text) OrElse Not IsNumeric(S_T2Text.Text) Then
 
         Else
 
@@ -551,7 +551,7 @@ Partial Public Class Design1Steps
 
         On Error Resume Next
 
-        If S_T1Text.Text = Nothing Then
+        If Not IsNumeric(S_T1Text.Text) OrElse Not IsNumeric(S_T2Text.Text) Then
 
         Else
 
@@ -600,7 +600,7 @@ Partial Public Class Design1Steps
         On Error Resume Next
 
         ' The tube side follows the same hot/cold rule as the shell-side handlers.
-        If T_T2Text.Text = Nothing Then
+        If Not IsNumeric(T_T1Text.Text) OrElse Not IsNumeric(T_T2Text.Text) Then
 
         Else
 
