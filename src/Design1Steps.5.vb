@@ -12,7 +12,7 @@ Partial Public Class Design1Steps
     Private Sub T_T2Text_TextChanged(sender As System.Object, e As System.EventArgs) Handles T_T2Text.TextChanged
         On Error Resume Next
         Dim Tc1, Tc2, TACold As Double
-        If T_T1Text.Text <> vbNullString Then
+        If IsNumeric(T_T1Text.Text) AndAlso IsNumeric(T_T2Text.Text) Then
             Tc1 = CDbl(T_T1Text.Text)
             Tc2 = CDbl(T_T2Text.Text)
             ' Arithmetic mean shown to three decimals, e.g. T1 = 20 and T2 = 80 gives 50.000.
@@ -731,7 +731,11 @@ Partial Public Class Design1Steps
             st.WriteLine(S_HText.Text)
 
             st.Close()
-            MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            If Err.Number <> 0 Then
+                MsgBox("The entry could not be saved.", MsgBoxStyle.Exclamation, "User Database")
+            Else
+                MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            End If
         End If
 
 
@@ -797,7 +801,11 @@ Partial Public Class Design1Steps
             st.WriteLine(T_HText.Text)
 
             st.Close()
-            MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            If Err.Number <> 0 Then
+                MsgBox("The entry could not be saved.", MsgBoxStyle.Exclamation, "User Database")
+            Else
+                MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            End If
         End If
     End Sub
 
@@ -851,7 +859,11 @@ Partial Public Class Design1Steps
             st.WriteLine(TubeArrangementCombo.Text)
 
             st.Close()
-            MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            If Err.Number <> 0 Then
+                MsgBox("The entry could not be saved.", MsgBoxStyle.Exclamation, "User Database")
+            Else
+                MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            End If
         End If
     End Sub
 
