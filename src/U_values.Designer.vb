@@ -143,7 +143,7 @@ Partial Class U_values
         Me.MinimizeBox = False
         Me.Name = "U_values"
         Me.Text = "Overall heat transfer coefficient"
-        Me.ToolTip1.SetToolTip(Me, "close")
+        Me.ToolTip1.SetToolTip(Me.Button1, "close")
         Me.GroupBox7.ResumeLayout(False)
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
