@@ -62,7 +62,12 @@ Public Class Uo
             Dim Writefile As StreamWriter
 
             ' CreateText replaces an existing file, which is why the overwrite prompt comes first.
+            Err.Clear()
             Writefile = File.CreateText(sFileName)
+            If Err.Number <> 0 Then
+                MsgBox("The file could not be created: " & Err.Description, MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
             ' The record is five lines: ID, SI flag, US flag, name, coefficient. The reader in
             ' ListBox1_SelectedIndexChanged expects exactly this order.
             Writefile.WriteLine(txtFields1.Text)
@@ -116,7 +121,7 @@ Public Class Uo
 
             End If
         Catch ex As Exception
-
+            MsgBox("An error has occurred: " + ex.Message, MsgBoxStyle.Critical, "Critical Error")
         End Try
     End Sub
 
@@ -130,6 +135,7 @@ Public Class Uo
         Dim fullFileName As String = ListBox1.SelectedItem
         'file reader opens the file
         Connection = File.OpenText(isoFolder & "\UserDB\U\" & fullFileName)
+        If Connection Is Nothing Then Exit Sub
 
         'read from name and heat transfer coefficient
         Do Until Connection.Peek = -1
