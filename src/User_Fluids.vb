@@ -40,7 +40,7 @@ Public Class User_Fluids
     End Sub
 
     Private Sub AddButton_Click(sender As Object, e As EventArgs) Handles AddButton.Click
-        On Error Resume Next
+        On Error GoTo SaveFailed
         If IDtxtFields.Text = vbNullString Or IDtxtFields.Text = "" Then
             MsgBox("Please enter a file name under ID", MsgBoxStyle.Critical, "Error")
         Else
@@ -95,6 +95,9 @@ Public Class User_Fluids
                 ListBox1.Items.Add(IDResult)
             Next
         End If
+        Exit Sub
+SaveFailed:
+        MsgBox("The record could not be saved: " & Err.Description, MsgBoxStyle.Critical, "Error")
     End Sub
 
     Private Sub cmdDelete_Click(sender As Object, e As EventArgs) Handles cmdDelete.Click
@@ -124,6 +127,7 @@ Public Class User_Fluids
                 Exit Sub
             End If
         Catch ex As Exception
+            MsgBox("The record could not be deleted: " & ex.Message, MsgBoxStyle.Critical, "Error")
         End Try
     End Sub
 
@@ -135,6 +139,7 @@ Public Class User_Fluids
         Dim currentDir As String = Application.StartupPath
         Dim selectedFluidID As String = CStr(ListBox1.SelectedItem)
         Dim readFluidData_File As StreamReader = File.OpenText(currentDir & "\UserDB\Fluids\" & selectedFluidID)
+        If readFluidData_File Is Nothing Then Exit Sub
         ' Each pass reads one whole 15-line block. A short file yields Nothing for the missing
         ' lines, which leaves those fields empty. A file with extra blocks ends up showing the
         ' last block.
