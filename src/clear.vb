@@ -2,18 +2,18 @@ Module clear
     Function clearall(ByVal Form As Form)
         On Error Resume Next
         Dim i As Integer = 0
-        For i = 1 To Form.Controls.Count - 1
+        For i = 0 To Form.Controls.Count - 1
             If TypeOf Form.Controls.Item(i) Is TextBox Then Form.Controls.Item(i).Text = ""
             If TypeOf Form.Controls.Item(i) Is ComboBox Then Form.Controls.Item(i).Text = ""
             If TypeOf Form.Controls.Item(i) Is Label Then Form.Controls.Item(i).Text = ""
-            If TypeOf Form.Controls.Item(i) Is CheckBox Then Form.Controls.Item(i).Controls.Clear()
+            If TypeOf Form.Controls.Item(i) Is CheckBox Then DirectCast(Form.Controls.Item(i), CheckBox).Checked = False
         Next i
         Form.Refresh()
     End Function
     Function cleartext(ByVal Form As Form)
         On Error Resume Next
         Dim i As Integer = 0
-        For i = 1 To Form.Controls.Count - 1
+        For i = 0 To Form.Controls.Count - 1
             If TypeOf Form.Controls.Item(i) Is TextBox Then Form.Controls.Item(i).Text = ""
             If TypeOf Form.Controls.Item(i) Is ComboBox Then Form.Controls.Item(i).Text = ""
         Next i
