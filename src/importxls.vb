@@ -89,6 +89,7 @@ Public Class importxls
         ' Fouling. The loader reads by position, so both lists must change together. The single
         ' file beside the executable is overwritten on every save.
         Dim MyStreamWriter = New StreamWriter(Application.StartupPath & "\cellref.dat")
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Critical Error") : Exit Sub
         MyStreamWriter.WriteLine(FileTextBox.Text)
         MyStreamWriter.WriteLine(SheetnameTextBox.Text)
         MyStreamWriter.WriteLine(B_NameCellTextBox.Text)
@@ -112,6 +113,7 @@ Public Class importxls
         MyStreamWriter.WriteLine(A_DenCellTextBox.Text)
         MyStreamWriter.WriteLine(A_FoulingCellTextBox.Text)
         MyStreamWriter.Close()
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Critical Error") : Exit Sub
         MsgBox("Saved!", MsgBoxStyle.Information, "Saved")
     End Sub
 
@@ -239,10 +241,10 @@ Public Class importxls
     End Sub
     Private Sub importvaluesButton_Click(sender As System.Object, e As System.EventArgs) Handles importvaluesButton.Click
         If FileTextBox.Text = "" Then MsgBox("Please Specify an excel file", MsgBoxStyle.Critical) : Exit Sub
-        ' This is placed after the empty-file check so that check can still return early. From
-        ' here on, a failed Open, an unknown sheet name or an unreadable reference only skips the
-        ' failing statement. Boxes whose read fails keep their previous text, and an empty cell
-        ' clears its box.
+        ' This is placed after the empty-file check so that check can still return early. A failed
+        ' Open or an unknown sheet name is reported and ends the import; an unreadable reference
+        ' only skips the failing statement. Boxes whose read fails keep their previous text, and an
+        ' empty cell clears its box.
         On Error Resume Next
 
         Dim app1 As New Excel.Application()
@@ -250,6 +252,7 @@ Public Class importxls
         xlworkbook = app1.Workbooks.Open(FileTextBox.Text)
 
         Dim xlsheet As Excel.Worksheet = xlworkbook.Worksheets(SheetnameTextBox.Text)
+        If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Critical Error") : app1.Quit() : releaseObject(app1) : Exit Sub
 
         app1.Visible = True
 
