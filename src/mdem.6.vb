@@ -48,7 +48,7 @@ Partial Module mdem
 
             Design1Steps.EnterTempCorrectionFactorRadiobutton.Checked = True
             Design1Steps.EstimateFLabel.Text = "-"
-            Design1Steps.EnterTempCorrectionFactorTextbox.Text = 1
+            Design1Steps.EnterTempCorrectionFactorTextbox.Text = 0.97
             Design1Steps.TrueTempDifferenceLabel.Text = FormatNumber(6.867, 3)
 
             Design1Steps.ExchangerTypeCombo.Text = "Fixed-tube plate"
