@@ -195,7 +195,7 @@ Partial Module mdem
         rate.HignoreVWCheckBox.Checked = True
         rate.HDensityTextbox.Text = 62.16
         rate.HChecktoCalculateCheckbox.Checked = True
-        rate.HFoulingFactorTextbox.Text = FormatNumber(0.000568, 4)
+        rate.HFoulingFactorTextbox.Text = FormatNumber(0.000568, 6)
 
         rate.CSpecifHCapacityTextbox.Text = 1
         rate.CThermalConductivityTextbox.Text = FormatNumber(0.35, 4)
@@ -203,7 +203,7 @@ Partial Module mdem
         rate.CIgnoreVWCheckBox.Checked = True
         rate.CDensityTextbox.Text = 62.24
         rate.CChecktoCalculateCheckbox.Checked = True
-        rate.CFoulingFactorTextbox.Text = FormatNumber(0.000568, 4)
+        rate.CFoulingFactorTextbox.Text = FormatNumber(0.000568, 6)
 
         rate.CounterCurrentRadiobutton.Checked = True
         rate.HTAChecktoCalculateCheckbox.Checked = True
