@@ -5,7 +5,7 @@ Module summaryexp
     ''' </summary>
     Public Function export(ByVal myfileext As String, ByVal myFolderBrowser As FolderBrowserDialog, ByVal myfilename As String, ByVal DGView As DataGridView)
         ' Errors are suppressed for the whole routine, so each statement runs even if an earlier
-        ' one failed, and one of the two message boxes is always reached.
+        ' one failed, and one of the message boxes is always reached.
         On Error Resume Next
         Dim fullname As String = myfilename & myfileext
 
@@ -40,7 +40,9 @@ Module summaryexp
 
             Next
 
+            Err.Clear()
             oSheet.SaveAs(sSaveasFileName)
+            Dim saveFailed As Boolean = (Err.Number <> 0)
 
             oBooks.Close()
 
@@ -50,7 +52,11 @@ Module summaryexp
             releaseObject(oAPP)
             releaseObject(oBooks)
             releaseObject(oSheet)
-            MsgBox("File Saved to " & vbNewLine & myFolderBrowser.SelectedPath, MsgBoxStyle.Information)
+            If saveFailed Then
+                MsgBox("File could not be saved to " & vbNewLine & myFolderBrowser.SelectedPath, MsgBoxStyle.Critical)
+            Else
+                MsgBox("File Saved to " & vbNewLine & myFolderBrowser.SelectedPath, MsgBoxStyle.Information)
+            End If
         Else
             MsgBox("Operation cancelled!", MsgBoxStyle.Critical)
         End If
@@ -681,10 +687,6 @@ Module summaryexp
         ExcelApp1.Visible = True
         ExcelApp1 = Nothing
         WSheet = Nothing
-        ' Close is skipped only when no workbook was opened.
-        If WBook IsNot Nothing Then
-            WBook.Close()
-        End If
         WBook = Nothing
         ExcelApp1.Quit()
 
