@@ -61,7 +61,12 @@ Public Class tubes
             Dim objWriter As System.IO.StreamWriter
 
             FILE_NAME = File_Path
+            Err.Clear()
             objWriter = System.IO.File.CreateText(FILE_NAME)
+            If Err.Number <> 0 Then
+                MsgBox("The tube could not be saved: " & Err.Description, MsgBoxStyle.Critical, "Error")
+                Exit Sub
+            End If
 
             ' The write order here is the file format: ID, SI flag, US flag, BWG, thickness, OD,
             ' pitch, length, arrangement. ListBox1_SelectedIndexChanged reads the lines back by
@@ -117,6 +122,7 @@ Public Class tubes
             End If
 
         Catch ex As Exception
+            MsgBox("An error has occurred: " & ex.Message, vbOKOnly + vbCritical, "Critical Error")
         End Try
 
 
@@ -129,6 +135,7 @@ Public Class tubes
         If ListBox1.SelectedIndex = -1 Then Exit Sub
         Dim objreader As System.IO.StreamReader
         objreader = System.IO.File.OpenText(Application.StartupPath & "\UserDB\Tubes\" & ListBox1.SelectedItem)
+        If Err.Number <> 0 Then Exit Sub
 
         ' Each pass reads one nine-line record; if a file holds more, the last record fills the
         ' fields.
