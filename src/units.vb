@@ -1,7 +1,7 @@
 Module units
     ''' <summary>
-    ''' TemperatureUnit2 is set only in the SI branch, so under US units it stays Nothing, or keeps
-    ''' "'K" from an earlier SI call.
+    ''' TemperatureUnit2 is set in both branches, to the absolute temperature unit of the selected
+    ''' system.
     ''' </summary>
     Public TemperatureUnit1 As String = Nothing
     Public TemperatureUnit2 As String = Nothing
@@ -73,9 +73,10 @@ Module units
         End If
 
         ' This is a separate If, not ElseIf, so when both flags are true the US labels overwrite
-        ' the SI ones. TemperatureUnit2 keeps its SI value.
+        ' the SI ones, TemperatureUnit2 included.
         If USUnit Then
             TemperatureUnit1 = "'F"
+            TemperatureUnit2 = "'R"
             PressureUnit1 = "psi"
             MassFlowRateUnit = "lb/h"
             VolumetricFlowUnit = "ft3/s"
