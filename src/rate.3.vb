@@ -186,7 +186,11 @@ Partial Public Class rate
             tw.Close()
 
 
-            MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            If Err.Number <> 0 Then
+                MsgBox("The entry could not be saved.", MsgBoxStyle.Exclamation, "User Database")
+            Else
+                MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            End If
 
 
         End If
@@ -236,7 +240,11 @@ Partial Public Class rate
             tw.WriteLine("")
             tw.Close()
 
-            MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            If Err.Number <> 0 Then
+                MsgBox("The entry could not be saved.", MsgBoxStyle.Exclamation, "User Database")
+            Else
+                MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            End If
 
         End If
     End Sub
@@ -280,7 +288,11 @@ Partial Public Class rate
             tw.WriteLine(T_TubeArrangementTextbox.Text)
 
             tw.Close()
-            MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            If Err.Number <> 0 Then
+                MsgBox("The entry could not be saved.", MsgBoxStyle.Exclamation, "User Database")
+            Else
+                MsgBox("Added to User database", MsgBoxStyle.Information, "User Database")
+            End If
 
         End If
     End Sub
