@@ -54,7 +54,7 @@ Public Class DatasheetTests
     ''' xlsTitle) and checks that Report1 holds the same values; the templates stay unchanged.
     ''' </summary>
     Private Sub Export(toExportForm As Action, xlsTitle As String, ByRef p As Dictionary(Of String, String))
-        Dim staged = {"Designrep.xltx", "Designrep.xlt"}.Select(Function(n) Path.Combine(Application.StartupPath, n)).ToList()
+        Dim staged = Ui.Run(Function() {"Designrep.xltx", "Designrep.xlt"}.Select(Function(n) Path.Combine(Application.StartupPath, n)).ToList())
         Dim before = staged.Select(Function(f) File.ReadAllBytes(f)).ToList()
         p = Ui.Run(Function()
                        toExportForm()
