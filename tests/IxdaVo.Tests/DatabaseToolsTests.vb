@@ -147,6 +147,13 @@ Public Class DatabaseToolsTests
                    Assert.Equal("42.5", c(valueBox).Text)
                    c("cmdDelete").PerformClick()
                    Assert.DoesNotContain("Rec1" & ext, list.Items.Cast(Of String)())
+                   ' An ID that is no file name is reported, and a listed file that is gone is not read
+                   c(idBox).Text = "No/Such"
+                   c("AddButton").PerformClick()
+                   Assert.Contains(Ui.TakeMessages(), Function(m) m.Contains("could not be"))
+                   list.Items.Add("Gone" & ext)
+                   list.SelectedItem = "Gone" & ext
+                   Assert.Equal("No/Such", c(idBox).Text)
                End Sub)
         Assert.False(IO.File.Exists(file))
     End Sub

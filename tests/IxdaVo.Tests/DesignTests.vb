@@ -296,9 +296,14 @@ Public Class DesignTests
                                c.ComboBox2.SelectedItem = "Case1"
                                Dim left = String.Join(",", c.DataGridView1.Columns.Cast(Of DataGridViewColumn)().Select(Function(x) x.HeaderText))
                                c.ClearButton.PerformClick()
-                               Return {refreshed, copied, left, c.DataGridView1.ColumnCount.ToString(), c.DataGridView1.RowCount.ToString()}
+                               Dim cleared = c.DataGridView1.ColumnCount.ToString()
+                               Ui.Forms.AddCaseButtonForm.CaseNameTextBox.Text = "Third"
+                               Ui.Forms.AddCaseButtonForm.AddCaseButton.PerformClick()
+                               Return {refreshed, copied, left, cleared, c.DataGridView1.RowCount.ToString(), c.DataGridView1.Columns(c.DataGridView1.ColumnCount - 1).HeaderText}
                            End Function)
-        Assert.Equal({"Changed", "Description" & vbTab & "Case 1 - First" & vbTab & "Case 2 - Second", "Description,Case 2 - Second", "1", "124"}, after)
-        Assert.Contains("Copied to Clipboard! you can paste the data in any document.", Ui.TakeMessages())
+        Assert.Equal({"Changed", "Description" & vbTab & "Case 1 - First" & vbTab & "Case 2 - Second", "Description,Case 2 - Second", "1", "124", "Case 1 - Third"}, after)
+        Dim asked = Ui.TakeMessages()
+        Assert.Contains("Copied to Clipboard! you can paste the data in any document.", asked)
+        Assert.Single(asked, Function(m) m.StartsWith("Are you sure you want to delete"))
     End Sub
 End Class

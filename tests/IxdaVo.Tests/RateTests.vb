@@ -84,6 +84,7 @@ Public Class RateTests
                    Assert.Equal("lb/h", r.Hflow_unit_shell.Text)
                    Assert.Equal("'F", r.CTemp_unit_shell.Text)
                    Assert.Equal(FormatNumber(6.571, 3), r.CPrandtlNumbTextbox.Text)
+                   Assert.Equal(FormatNumber(0.000568, 6), r.CFoulingFactorTextbox.Text)
                End Sub)
         RunSteps(r)
         Ui.Run(Sub()
