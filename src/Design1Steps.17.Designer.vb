@@ -1,4 +1,0 @@
-Partial Class Design1Steps
-    Inherits System.Windows.Forms.Form
-
-End Class

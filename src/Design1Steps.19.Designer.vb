@@ -1,4 +1,0 @@
-Partial Public Class Design1Steps
-    Inherits System.Windows.Forms.Form
-
-End Class
