@@ -44,7 +44,7 @@ Public Class DatabaseToolsTests
         End Try
     End Function
 
-    ' 1. Tube counts
+    ' Tube counts
     <Fact>
     Public Sub TubeCountsOpenedInSICountsWithoutPickingUnitsAgain()
         Ui.Run(Sub()
@@ -74,7 +74,7 @@ Public Class DatabaseToolsTests
                End Sub)
     End Sub
 
-    ' 2. Standard tube sizes
+    ' Standard tube sizes
     <Fact>
     Public Sub PipeSizesListInchesAndMillimetresRowByRow()
         Ui.Run(Sub()
@@ -94,7 +94,7 @@ Public Class DatabaseToolsTests
                End Sub)
     End Sub
 
-    ' 3. Heat transfer coefficient and overall U tables
+    ' Heat transfer coefficient and overall U tables
     <Fact>
     Public Sub HeatTransferTablesShowSIAndUSValues()
         Ui.Run(Sub()
@@ -114,7 +114,7 @@ Public Class DatabaseToolsTests
                End Sub)
     End Sub
 
-    ' 4. User databases: add, list, search, read back, delete; an empty ID is refused
+    ' User databases: add, list, search, read back, delete; an empty ID is refused
     <Theory>
     <InlineData("Command11", "tubes", "txtFields1", "BWGTextBox", ".tube")>
     <InlineData("Command10", "User_Fluids", "IDtxtFields", "NametxtFields", ".fluid")>
@@ -158,7 +158,7 @@ Public Class DatabaseToolsTests
         Assert.False(IO.File.Exists(file))
     End Sub
 
-    ' 5. Units view
+    ' Units view
     <Fact>
     Public Sub UnitsViewFillsTheBoxesAndLeavesOneStartOptionChecked()
         Ui.Run(Sub()
@@ -177,7 +177,7 @@ Public Class DatabaseToolsTests
                End Sub)
     End Sub
 
-    ' 6. Settings
+    ' Settings
     <Fact>
     Public Sub SettingsRestoreDefaultsAndSaveIsTheDemoNotice()
         Ui.TakeMessages()
@@ -196,7 +196,7 @@ Public Class DatabaseToolsTests
         Assert.Equal({"Are you sure you want to restore default setting?", "This feature is disabled in this Demo version"}, Ui.TakeMessages())
     End Sub
 
-    ' 7. Database location
+    ' Database location
     <Fact>
     Public Sub DatabaseLocationStartsTheSavedProgramOrAsksForIt()
         Dim txt = Path.Combine(Ui.Run(Function() Application.StartupPath), "dblocation.txt")
@@ -218,7 +218,7 @@ Public Class DatabaseToolsTests
         Assert.True(Ui.Run(Function() Ui.Forms.dblocation.Visible))
     End Sub
 
-    ' 8. Import a physical property XML file
+    ' Import a physical property XML file
     <Fact>
     Public Sub XmlImportFillsTheListsAndSelectsAComponentsValues()
         Dim xml = Path.Combine(Path.GetTempPath(), "ixdavo-props.xml")
@@ -247,7 +247,7 @@ Public Class DatabaseToolsTests
         Assert.Equal({"This feature is not available in this Demo version"}, messages)
     End Sub
 
-    ' 9. About, Windows menu, toolbar and error log toggles
+    ' About, Windows menu, toolbar and error log toggles
     <Fact>
     Public Sub AboutWindowsMenuAndViewToggles()
         Ui.Run(Sub()
