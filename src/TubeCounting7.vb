@@ -54,35 +54,34 @@ Module TubeCounting7
 
         End If
 
-        ' These rows repeat the conditions above and run after them, so their values are returned:
-        ' an 8 shell with 2 passes gives 4, not 12.
-        If DS_Count = "8" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "2" Then
+        ' TEMA U (U-tube bundle): 2, 4 and 6 passes only.
+        If DS_Count = "8" And TEMA_U_Count And Np_Count = "2" Then
             Nt_Count = "4"
         End If
-        If DS_Count = "10" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "2" Then
+        If DS_Count = "10" And TEMA_U_Count And Np_Count = "2" Then
             Nt_Count = "12"
         End If
-        If DS_Count = "12" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "2" Then
+        If DS_Count = "12" And TEMA_U_Count And Np_Count = "2" Then
             Nt_Count = "26"
         End If
 
-        If DS_Count = "8" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "4" Then
+        If DS_Count = "8" And TEMA_U_Count And Np_Count = "4" Then
             Nt_Count = "4"
         End If
-        If DS_Count = "10" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "4" Then
+        If DS_Count = "10" And TEMA_U_Count And Np_Count = "4" Then
             Nt_Count = "8"
         End If
-        If DS_Count = "12" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "4" Then
+        If DS_Count = "12" And TEMA_U_Count And Np_Count = "4" Then
             Nt_Count = "20"
         End If
 
-        If DS_Count = "8" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "6" Then
+        If DS_Count = "8" And TEMA_U_Count And Np_Count = "6" Then
             Nt_Count = "6"
         End If
-        If DS_Count = "10" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "6" Then
+        If DS_Count = "10" And TEMA_U_Count And Np_Count = "6" Then
             Nt_Count = "12"
         End If
-        If DS_Count = "12" And (TEMA_S_Count Or TEMA_P_Count) And Np_Count = "6" Then
+        If DS_Count = "12" And TEMA_U_Count And Np_Count = "6" Then
             Nt_Count = "12"
         End If
 

@@ -70,6 +70,21 @@ Public Class DatabaseToolsTests
                        Pick(.ODPitchComboBox, "OD =1.25 inch and Pt= 25/16 inch")
                        .CountButton.PerformClick()
                        Assert.Equal("Demo", .NumberoftubesLabel.Text)
+                       ' Table C-7: rear heads S and U have their own rows
+                       Pick(.TEMARearHeadTypeComboBox, "S")
+                       Pick(.TubeOrientationComboBox, "Square Pitch")
+                       Pick(.ODPitchComboBox, "OD =1.25 inch and Pt= 25/16 inch")
+                       Pick(.TubePassesComboBox, "2")
+                       Pick(.ShellIDComboBox, "8")
+                       .CountButton.PerformClick()
+                       Assert.Equal("12", .NumberoftubesLabel.Text)
+                       Pick(.TEMARearHeadTypeComboBox, "U")
+                       Pick(.TubeOrientationComboBox, "Square Pitch")
+                       Pick(.ODPitchComboBox, "OD =1.25 inch and Pt= 25/16 inch")
+                       Pick(.TubePassesComboBox, "2")
+                       Pick(.ShellIDComboBox, "8")
+                       .CountButton.PerformClick()
+                       Assert.Equal("4", .NumberoftubesLabel.Text)
                    End With
                End Sub)
     End Sub
@@ -212,6 +227,15 @@ Public Class DatabaseToolsTests
                                                 End Sub)
         Assert.Equal({"Saved!"}, messages)
         Assert.Equal("/bin/true", File.ReadAllLines(txt)(0))
+        ' A location that another program holds is not reported saved
+        Using lock As New FileStream(txt, FileMode.Open, FileAccess.Read, FileShare.Read)
+            Ui.Run(Sub()
+                       NewStart()
+                       Main.PhyProDatabaseLocationSettingsToolStripMenuItem.PerformClick()
+                       Ui.Forms.dblocation.Save.PerformClick()
+                   End Sub)
+        End Using
+        Assert.Equal({"The location could not be saved."}, Ui.TakeMessages())
         File.Delete(txt)
         Ui.Run(Sub() Main.PhysProps.PerformClick())
         Assert.StartsWith("An error has occurred: ", Ui.TakeMessages().Single())
