@@ -41,7 +41,11 @@ Public Class dblocation
         Dim file As New System.IO.StreamWriter(Application.StartupPath & "\dblocation.txt")
         file.WriteLine(locationtext.Text)
         file.Close()
-        MsgBox("Saved!", MsgBoxStyle.Information)
+        If Err.Number <> 0 Then
+            MsgBox("The location could not be saved.", MsgBoxStyle.Exclamation)
+        Else
+            MsgBox("Saved!", MsgBoxStyle.Information)
+        End If
     End Sub
 
     Private Sub closedb_Click(sender As Object, e As EventArgs) Handles closedb.Click
