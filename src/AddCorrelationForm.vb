@@ -132,13 +132,21 @@ Public Class AddCorrelationForm
             Next
             If dgDataView.Rows(i).IsNewRow = False Then strBuilder.AppendLine(String.Join(delimiter, arr))
         Next
-        ' The file is replaced, not appended; an empty grid writes an empty file.
+        ' The file is replaced, not appended; an empty grid writes an empty file. A failed write
+        ' reaches the caller.
+        On Error GoTo 0
         System.IO.File.WriteAllText(fileName, strBuilder.ToString())
     End Sub
     Private Sub readfiletodatagrid(ByRef fname As String)
 
         On Error Resume Next
         Dim lines As String() = IO.File.ReadAllLines(fname)
+        ' A file that cannot be read is not rewritten from the empty grid while this window is open.
+        If lines Is Nothing Then
+            MsgBox("The correlations file could not be read.", MsgBoxStyle.Critical, "Error")
+            AddButton.Enabled = False
+            SaveButton.Enabled = False
+        End If
         For Each line As String In lines
             DataGridView1.Rows.Add(line.Split(","))
         Next
@@ -150,7 +158,11 @@ Public Class AddCorrelationForm
         Dim dataFile As String = Application.StartupPath & "\nudata.csv" 'File path
         SaveGridDataInFile(dataFile, DataGridView1)
 
-        MsgBox("Saved!", vbInformation, "Save")
+        If Err.Number <> 0 Then
+            MsgBox("The correlations could not be saved.", MsgBoxStyle.Exclamation, "Save")
+        Else
+            MsgBox("Saved!", vbInformation, "Save")
+        End If
 
     End Sub
 

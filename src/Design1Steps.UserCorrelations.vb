@@ -60,8 +60,8 @@ Partial Public Class Design1Steps
     End Sub
 
     Private Sub TCorr2DataGridView_RowEnter(sender As Object, e As DataGridViewCellEventArgs) Handles TCorr2DataGridView.RowEnter
-        ' Under On Error Resume Next a failing line is skipped. A CDbl that fails leaves its
-        ' variable at 0, and the Nu is still computed and shown.
+        ' Under On Error Resume Next a failing line is skipped. When a CDbl below fails, the Nu box
+        ' is left empty.
         On Error Resume Next
         ' Clearing the list-box choice keeps the built-in and user correlations from looking
         ' selected together.
@@ -95,7 +95,7 @@ Partial Public Class Design1Steps
             NuValue = CDbl(Calculate_User_Correlation(TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, ReynoldsNumber, PrNumber, 1.0, 1.0))
         End If
         ' The Nu is shown to three decimals.
-        T_NuTextBox.Text = FormatNumber(NuValue, 3)
+        If Err.Number <> 0 Then T_NuTextBox.Clear() Else T_NuTextBox.Text = FormatNumber(NuValue, 3)
     End Sub
 
     ''' <summary>
@@ -167,7 +167,7 @@ Partial Public Class Design1Steps
         Else
             SNuValue = CDbl(Calculate_User_Correlation(SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, SReynoldsNumber, SPrandtl, 1.0, 1.0))
         End If
-        S_NuTextBox.Text = FormatNumber(SNuValue, 3)
+        If Err.Number <> 0 Then S_NuTextBox.Clear() Else S_NuTextBox.Text = FormatNumber(SNuValue, 3)
     End Sub
 
 End Class

@@ -18,8 +18,9 @@ Module UserCorrelationsModule
          Get_CSV_Values(Application.StartupPath + "\nudata.csv", CorrelationName, ValueC, ValueN, ValueM, ValueK)
 
 
-         If IgnoreViscTerms = False Then Nu = (ValueC) * (Re ^ ValueN) * (Pr ^ ValueM) * ((Visc / Viscw) ^ ValueK) _
-         Else Nu = (ValueC) * (Re ^ ValueN) * (Pr ^ ValueM)
+         ' Val reads the file's dot decimals under any culture, and a name with no line gives 0.
+         If IgnoreViscTerms = False Then Nu = Val(ValueC) * (Re ^ Val(ValueN)) * (Pr ^ Val(ValueM)) * ((Visc / Viscw) ^ Val(ValueK)) _
+         Else Nu = Val(ValueC) * (Re ^ Val(ValueN)) * (Pr ^ Val(ValueM))
 
       End If
 

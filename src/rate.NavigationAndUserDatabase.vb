@@ -512,8 +512,8 @@ Partial Public Class rate
             T_corr = Calculate_User_Correlation(TCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, T_Re, T_Pr, 1, 1)
         End If
         ' The result is shown with three decimals, e.g. 123.4567 shows as 123.457, with grouping
-        ' taken from regional settings.
-        T_NuTextBox.Text = FormatNumber(T_corr, 3, , , )
+        ' taken from regional settings. A value above that failed to convert leaves the box empty.
+        If Err.Number <> 0 Then T_NuTextBox.Clear() Else T_NuTextBox.Text = FormatNumber(T_corr, 3, , , )
 
     End Sub
 
@@ -563,7 +563,7 @@ Partial Public Class rate
         Else
             T_corr = Calculate_User_Correlation(SCorr2DataGridView.Rows(e.RowIndex).Cells(0).Value.ToString, True, T_Re, T_Pr, 1, 1)
         End If
-        S_NuTextBox.Text = FormatNumber(T_corr, 3, , , )
+        If Err.Number <> 0 Then S_NuTextBox.Clear() Else S_NuTextBox.Text = FormatNumber(T_corr, 3, , , )
 
     End Sub
 

@@ -229,6 +229,16 @@ Public Class DesignTests
             Sub()
                 ' The design form's Load lists the file; no refresh.
                 DesignFlow.OpenDesign(DesignFlow.Example1)
+                ' Before the steps give Re and Pr, a row entered shows no Nu
+                Dim early = Ui.Run(Function()
+                                       Dim d = Ui.Forms.Design1Steps
+                                       DesignFlow.ShowTab(d.TCorr2DataGridView)
+                                       DesignFlow.EnterRow(d.TCorr2DataGridView, "Row B")
+                                       DesignFlow.ShowTab(d.SCorr2DataGridView)
+                                       DesignFlow.EnterRow(d.SCorr2DataGridView, "Row B")
+                                       Return {d.T_NuTextBox.Text, d.S_NuTextBox.Text}
+                                   End Function)
+                Assert.Equal({"", ""}, early)
                 DesignFlow.Calculate(4)
                 Dim seen = Ui.Run(Function()
                                       Dim d = Ui.Forms.Design1Steps
@@ -261,6 +271,62 @@ Public Class DesignTests
                                       Return d.S_NuTextBox.Text
                                   End Function)
                 Assert.Equal(Nu(0.36, 0.55, 0.33, 19000, 7.485), seen)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CorrelationFileWithDotsIsReadAlikeUnderACommaCulture()
+        Dim kept = Threading.Thread.CurrentThread.CurrentCulture
+        Try
+            Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+            DesignFlow.WithNudata({"Row A,0.5,0.8,0.4,0,x"},
+                Sub()
+                    DesignFlow.OpenDesign(DesignFlow.Example1)
+                    DesignFlow.Calculate(4)
+                    Dim seen = Ui.Run(Function()
+                                          Dim d = Ui.Forms.Design1Steps
+                                          DesignFlow.ShowTab(d.TCorr2DataGridView)
+                                          DesignFlow.EnterRow(d.TCorr2DataGridView, "Row A")
+                                          Return {FormatNumber(0.5 * 3540 ^ 0.8 * 48.955 ^ 0.4, 3), d.T_NuTextBox.Text}
+                                      End Function)
+                    Assert.Equal(seen(0), seen(1))
+                End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = kept
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CorrelationFileThatCannotBeReadIsKeptAndAFailedSaveIsReported()
+        DesignFlow.WithNudata({"Kept,1,0.8,0.4,0,x"},
+            Sub()
+                Dim path = Ui.Run(Function() Application.StartupPath & "/nudata.csv")
+                Dim open = Sub() Ui.Run(Sub()
+                                            Dim main = CType(Ui.MainForm, SoftwareMainForm)
+                                            main.CloseAllToolStripMenuItem.PerformClick()
+                                            main.NusseltNumberCorrelationsToolStripMenuItem.PerformClick()
+                                        End Sub)
+                Ui.TakeMessages()
+                ' Opened while another program holds the file: nothing is added over it
+                Using lock As New FileStream(path, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                    open()
+                End Using
+                Ui.Run(Sub()
+                           Dim a = Ui.Forms.AddCorrelationForm
+                           a.NameTextBox.Text = "New"
+                           a.CTextBox.Text = "1"
+                           a.nTextBox.Text = "1"
+                           a.mTextBox.Text = "1"
+                           a.AddButton.PerformClick()
+                       End Sub)
+                Assert.Contains("Kept,1,0.8,0.4,0,x", File.ReadAllLines(path))
+                Assert.Contains(Ui.TakeMessages(), Function(m) m.Contains("could not be read"))
+                ' Saved while another program holds the file: not reported saved
+                open()
+                Using lock As New FileStream(path, FileMode.Open, FileAccess.Read, FileShare.Read)
+                    Ui.Run(Sub() Ui.Forms.AddCorrelationForm.SaveButton.PerformClick())
+                End Using
+                Assert.Equal({"The correlations could not be saved."}, Ui.TakeMessages())
             End Sub)
     End Sub
 

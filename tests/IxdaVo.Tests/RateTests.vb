@@ -145,6 +145,16 @@ Public Class RateTests
         File.WriteAllLines(csv, {"UserA,0.023,0.8,0.4,0,first", "UserB,0.5,0.5,0.3,0.14,second"})
         Try
             Dim r = OpenRating(Example4)
+            ' Before step 3 gives Re and Pr, a row entered shows no Nu
+            Ui.Run(Sub()
+                       For Each g In {New With {.Page = r.TP6, .Tabs = r.TubeNuTabControl, .Grid = r.TCorr2DataGridView, .Nu = r.T_NuTextBox},
+                                      New With {.Page = r.TP7, .Tabs = r.ShellNuTabControl, .Grid = r.SCorr2DataGridView, .Nu = r.S_NuTextBox}}
+                           r.TabControl1.SelectedTab = g.Page
+                           g.Tabs.SelectedIndex = 1
+                           g.Grid.CurrentCell = g.Grid.Rows(0).Cells(0)
+                           Assert.Equal("", g.Nu.Text)
+                       Next
+                   End Sub)
             Calculate(r, r.TP3, r.Calculate2Button)
             Ui.Run(Sub()
                        For Each g In {New With {.Page = r.TP6, .Tabs = r.TubeNuTabControl, .Grid = r.TCorr2DataGridView, .Desc = CType(r.T_CorrelationDescLabel, Control), .Nu = r.T_NuTextBox, .Re = 28100.0, .Pr = 6.546},
