@@ -145,10 +145,11 @@ Public Class RateTests
         File.WriteAllLines(csv, {"UserA,0.023,0.8,0.4,0,first", "UserB,0.5,0.5,0.3,0.14,second"})
         Try
             Dim r = OpenRating(Example4)
+            Dim sides = Ui.Run(Function() {New With {.Page = r.TP6, .Tabs = r.TubeNuTabControl, .Grid = r.TCorr2DataGridView, .Desc = CType(r.T_CorrelationDescLabel, Control), .Nu = r.T_NuTextBox, .Re = 28100.0, .Pr = 6.546},
+                                            New With {.Page = r.TP7, .Tabs = r.ShellNuTabControl, .Grid = r.SCorr2DataGridView, .Desc = CType(r.S_correlationdesctextLabel, Control), .Nu = r.S_NuTextBox, .Re = 29400.0, .Pr = 5.424}})
             ' Before step 3 gives Re and Pr, a row entered shows no Nu
             Ui.Run(Sub()
-                       For Each g In {New With {.Page = r.TP6, .Tabs = r.TubeNuTabControl, .Grid = r.TCorr2DataGridView, .Nu = r.T_NuTextBox},
-                                      New With {.Page = r.TP7, .Tabs = r.ShellNuTabControl, .Grid = r.SCorr2DataGridView, .Nu = r.S_NuTextBox}}
+                       For Each g In sides
                            r.TabControl1.SelectedTab = g.Page
                            g.Tabs.SelectedIndex = 1
                            g.Grid.CurrentCell = g.Grid.Rows(0).Cells(0)
@@ -157,8 +158,7 @@ Public Class RateTests
                    End Sub)
             Calculate(r, r.TP3, r.Calculate2Button)
             Ui.Run(Sub()
-                       For Each g In {New With {.Page = r.TP6, .Tabs = r.TubeNuTabControl, .Grid = r.TCorr2DataGridView, .Desc = CType(r.T_CorrelationDescLabel, Control), .Nu = r.T_NuTextBox, .Re = 28100.0, .Pr = 6.546},
-                                      New With {.Page = r.TP7, .Tabs = r.ShellNuTabControl, .Grid = r.SCorr2DataGridView, .Desc = CType(r.S_correlationdesctextLabel, Control), .Nu = r.S_NuTextBox, .Re = 29400.0, .Pr = 5.424}}
+                       For Each g In sides
                            r.TabControl1.SelectedTab = g.Page
                            g.Tabs.SelectedIndex = 1
                            Assert.Equal(2, g.Grid.RowCount)
